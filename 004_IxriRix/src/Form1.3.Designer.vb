@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GlassButton30 As Glass.GlassButton
+    Friend WithEvents PageSlider1 As DevComponents.DotNetBar.Controls.PageSlider
+    Friend WithEvents PageSliderPage1 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PageSliderPage2 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage3 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage4 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents GlassButton31 As Glass.GlassButton
+    Friend WithEvents GlassButton32 As Glass.GlassButton
+    Friend WithEvents BalloonTip1 As DevComponents.DotNetBar.BalloonTip
+    Friend WithEvents GlassButton33 As Glass.GlassButton
+    Friend WithEvents GlassButton34 As Glass.GlassButton
+    Friend WithEvents GlassButton35 As Glass.GlassButton
+    Friend WithEvents GlassButton36 As Glass.GlassButton
+    Friend WithEvents GlassButton37 As Glass.GlassButton
+    Friend WithEvents GlassButton38 As Glass.GlassButton
+    Friend WithEvents GlassButton39 As Glass.GlassButton
+    Friend WithEvents GlassButton40 As Glass.GlassButton
+    Friend WithEvents GlassButton41 As Glass.GlassButton
+    Friend WithEvents GlassButton42 As Glass.GlassButton
+    Friend WithEvents GlassButton43 As Glass.GlassButton
+    Friend WithEvents GlassButton45 As Glass.GlassButton
+    Friend WithEvents GlassButton46 As Glass.GlassButton
+    Friend WithEvents Panel7 As UI.Glass.Panel
+    Friend WithEvents GlassButton47 As Glass.GlassButton
+    Friend WithEvents GlassButton48 As Glass.GlassButton
+    Friend WithEvents GlassButton49 As Glass.GlassButton
+    Friend WithEvents GlassButton50 As Glass.GlassButton
+    Friend WithEvents GlassButton51 As Glass.GlassButton
+    Friend WithEvents GlassButton52 As Glass.GlassButton
+    Friend WithEvents GlassButton53 As Glass.GlassButton
+    Friend WithEvents GlassButton54 As Glass.GlassButton
+    Friend WithEvents GlassButton55 As Glass.GlassButton
+    Friend WithEvents GlassButton56 As Glass.GlassButton
+    Friend WithEvents ButtonX5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Animator2 As AnimatorNS.Animator
+    Friend WithEvents Panel8 As UI.Glass.Panel
+    Friend WithEvents ButtonX6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX8 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX9 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX10 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX11 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel9 As UI.Glass.Panel
+End Class
