@@ -22,6 +22,9 @@ Partial Public Class Form1
     Friend WithEvents ButtonX22 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ButtonX23 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ButtonX24 As DevComponents.DotNetBar.ButtonX
+    Dim drag As Boolean
+    Dim mousex As Integer
+    Dim mousey As Integer
 
     Public Event SpeechRecognized As EventHandler(Of SpeechRecognizedEventArgs)
     Public Event SpeechRecognitionRejected As EventHandler(Of SpeechRecognitionRejectedEventArgs)
