@@ -69,8 +69,7 @@ Public Class Destructors
 
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
-        ' A new Ex_1 window opens on every click, while ButtonX1 shows Ex_2 without creating a new
-        ' instance.
+        ' A new sample window opens on every click, as with ButtonX1 and Ex_2.
         Dim x1 As New OO_CodeSamples.Ex_1
         x1.Show()
 
@@ -78,7 +77,8 @@ Public Class Destructors
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
-        Ex_2.Show()
+        Dim x2 As New OO_CodeSamples.Ex_2
+        x2.Show()
     End Sub
 
 End Class

@@ -113,7 +113,7 @@ Partial Class Form1
         Me.ButtonX6.Size = New System.Drawing.Size(158, 46)
         Me.ButtonX6.Style = CType(8, DevComponents.DotNetBar.eDotNetBarStyle)
         Me.ButtonX6.TabIndex = 5
-        Me.ButtonX6.Text = "Overloading the = Operator"
+        Me.ButtonX6.Text = "Overloading the + Operator"
         '
         'ButtonX7
         '
