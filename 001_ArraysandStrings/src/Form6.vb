@@ -32,6 +32,8 @@ Public Class Form6
     ''' its narration. The "Welcome!" tab has no branch, so returning to it speaks nothing.
     ''' </summary>
     Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
+        ' When muted, nothing is spoken.
+        If CheckBox1.Checked Then Exit Sub
         If TabControl1.SelectedTab.Text = "Introduction" Then
             ' Pause, Dispose, then a new synthesizer: this cuts off any prompt still queued from
             ' SpeakAsync, so two tabs' narrations never overlap. The disposed instance cannot be

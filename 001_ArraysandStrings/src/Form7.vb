@@ -1,0 +1,10 @@
+''' <summary>
+''' Code sample for the "String Input" tab.
+''' </summary>
+Public Class Form7
+
+    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Resolved from the working directory, not the executable's folder; missing files throw.
+        RichTextBox1.LoadFile("Code Samples\strings_getline.rtf")
+    End Sub
+End Class
