@@ -944,7 +944,7 @@ Partial Class Form1
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(682, 75)
         Me.Label29.TabIndex = 21
-        Me.Label29.Text = "The logical AND operator, written as (&&), combines expressions. The " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "resulting express" & _
+        Me.Label29.Text = "The logical AND operator, written as (&&&&), combines expressions. The " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "resulting express" & _
             "ion evaluates to true (1), only if the original expressions " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "are true."
         Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -956,7 +956,7 @@ Partial Class Form1
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(326, 29)
         Me.Label28.TabIndex = 20
-        Me.Label28.Text = "Logical AND operator (&&)"
+        Me.Label28.Text = "Logical AND operator (&&&&)"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label27
