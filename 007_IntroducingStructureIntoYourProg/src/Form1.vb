@@ -145,7 +145,7 @@ Public Class Form1
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
-                synth.SpeakAsync("The prototype of a function provides the basic information that the compiler needs to check that you are using a function correctly.It specifies the parameters to be passed to the function, the function name, and the type of the return value — basically, it contains the same information as appears in the function header, with the addition of a semicolon.Clearly, the number of parameters and their types must be the same in the function prototype as they are in the function header in the definition of the function.")
+                synth.SpeakAsync("The prototype of a function provides the basic information that the compiler needs to check that you are using a function correctly. It specifies the parameters to be passed to the function, the function name, and the type of the return value — basically, it contains the same information as appears in the function header, with the addition of a semicolon. Clearly, the number of parameters and their types must be the same in the function prototype as they are in the function header in the definition of the function.")
             ElseIf TabControl1.SelectedTab.Text = "Function Prototype (contd.)" Then
                 synth.Pause()
                 synth.Dispose()
