@@ -30,6 +30,12 @@ Namespace DevComponents.DotNetBar
         Public Property ColorTable As eButtonColor
         Public Property Style As eDotNetBarStyle
 
+        Public Sub New()
+            ' A plain button look, whatever the colours of the container it sits in.
+            BackColor = SystemColors.Control
+            ForeColor = SystemColors.ControlText
+        End Sub
+
         Public Overrides Property Text As String
             Get
                 Return MyBase.Text

@@ -93,9 +93,10 @@ Public Class CLR_Part2
 
             synth.SelectVoiceByHints(VoiceGender.Female)
 
-            ' Only Panel2 is reset here. Panel1 and Panel3 keep whatever visibility the earlier
-            ' button clicks left them in.
+            ' The walkthrough starts again from Panel1 each time this tab is selected.
+            Panel1.Visible = True
             Panel2.Visible = False
+            Panel3.Visible = False
 
             synth.SpeakAsync("" + _
                                 "In this program, we try to find the cost of painting a room, given its dimensions and the cost per square meter. The first few lines in main " + _

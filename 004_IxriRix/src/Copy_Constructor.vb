@@ -26,6 +26,7 @@ Public Class Copy_Constructor
         ' The same len is passed as the destination size, so strcpy_s is bounded by the buffer
         ' just allocated.
         strTnD.AppendLine("strcpy_s(pmessage, len, msg.pmessage);")
+        strTnD.AppendLine("}")
         strInput = strTnD.ToString
         MessageBox.Show(strInput)
 

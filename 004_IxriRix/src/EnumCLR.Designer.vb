@@ -36,6 +36,7 @@ Partial Class EnumCLR
         Me.PictureBox5 = New System.Windows.Forms.PictureBox()
         Me.TabPage7 = New System.Windows.Forms.TabPage()
         Me.PictureBox6 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
@@ -49,6 +50,7 @@ Partial Class EnumCLR
         CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage7.SuspendLayout()
         CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'TabControl1
@@ -102,6 +104,7 @@ Partial Class EnumCLR
         '
         'TabPage4
         '
+        Me.TabPage4.Controls.Add(Me.PictureBox7)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
@@ -203,6 +206,16 @@ Partial Class EnumCLR
         Me.PictureBox6.TabIndex = 12
         Me.PictureBox6.TabStop = False
         '
+        'PictureBox7
+        '
+        Me.PictureBox7.Image = My.Resources.Resources.Slide41
+        Me.PictureBox7.Location = New System.Drawing.Point(1, 2)
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(746, 429)
+        Me.PictureBox7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox7.TabIndex = 12
+        Me.PictureBox7.TabStop = False
+        '
         'EnumCLR
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -229,6 +242,7 @@ Partial Class EnumCLR
         CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage7.ResumeLayout(False)
         CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -246,4 +260,5 @@ Partial Class EnumCLR
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
 End Class

@@ -22,8 +22,6 @@ Public Class Functions_1
     End Sub
 
     Private Sub TabControl1_Selected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
-        ' Mute is only read when a tab is selected, so ticking it does not stop narration already
-        ' playing.
         If CheckBox1.Checked = False Then
             Dim TabName = TabControl1.SelectedTab.Text
 
@@ -59,6 +57,19 @@ Public Class Functions_1
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Similar to normal pointers, you can have arrays of pointers to functions. Shown is a snippet to demonstrate. The initializing is optional – you can do that later if you want. To call the function cube using the pointer, you can do as shown.")
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checking stops the narration; unchecking reads the current tab's text again.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked Then
+            synth.Pause()
+            synth.Dispose()
+            synth = New SpeechSynthesizer()
+        Else
+            TabControl1_Selected(TabControl1, Nothing)
         End If
     End Sub
 

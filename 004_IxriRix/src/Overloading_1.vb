@@ -23,8 +23,7 @@ Public Class Overloading_1
     Dim synth As New SpeechSynthesizer
     ''' <summary>
     ''' Tabs are matched by caption text, so renaming a tab in the designer silences its narration.
-    ''' Tabs with no matching caption leave any narration already under way running. Checking Mute
-    ''' only blocks new narration and does not stop speech already playing.
+    ''' Tabs with no matching caption leave any narration already under way running.
     ''' </summary>
     Private Sub TabControl1_Selected(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
         If CheckBox1.Checked = False Then
@@ -72,6 +71,19 @@ Public Class Overloading_1
                 synth.SpeakAsync("A member function always provides the left argument as the pointer this. Because the left operator in this case is double, you can’t implement it as a member function. This leaves you with two options – a normal function or a friend function. Since you don’t need to access the private members of the class, you don’t need to use a friend function. Hence we make an ordinary function and place it outside the class definition.")
 
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checking Mute stops the narration; unchecking reads the current tab's text again.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked Then
+            synth.Pause()
+            synth.Dispose()
+            synth = New SpeechSynthesizer
+        Else
+            TabControl1_Selected(TabControl1, Nothing)
         End If
     End Sub
 End Class

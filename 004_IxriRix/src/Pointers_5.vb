@@ -127,4 +127,12 @@ Public Class Pointers_5
         CodeSamples.TabControl2.SelectedTab = CodeSamples.TabPage11
         CodeSamples.TabControl3.SelectedTab = CodeSamples.TabPage19
     End Sub
+
+    ''' <summary>
+    ''' Disposing here ends any narration still playing when the window closes.
+    ''' </summary>
+    Private Sub Pointers_5_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        synth.Pause()
+        synth.Dispose()
+    End Sub
 End Class

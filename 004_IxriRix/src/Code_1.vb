@@ -1,0 +1,3 @@
+Public Class Code_1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Expl1
+
+End Class

@@ -1,0 +1,29 @@
+Imports System.Speech.Synthesis
+
+''' <summary>
+''' The for each loop of C++/CLI and an example that uses it on a String. Selecting a tab reads
+''' its text aloud.
+''' </summary>
+Public Class ForEachCLR
+
+    Dim synth As New SpeechSynthesizer()
+
+    Private Sub TabControl1_Selected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
+        ' Each tab reads the text shown on it. The cases match the tab captions exactly, so renaming
+        ' a tab in the designer silences it.
+        Dim topic As String = ""
+        Select Case TabControl1.SelectedTab.Text
+            Case "Introduction"
+                topic = Label2.Text
+            Case "Example"
+                topic = Label5.Text
+        End Select
+        ' A disposed synthesizer cannot be reused, so the previous topic is stopped and a new
+        ' instance speaks.
+        synth.Pause()
+        synth.Dispose()
+        synth = New SpeechSynthesizer()
+        synth.SelectVoiceByHints(VoiceGender.Female)
+        synth.SpeakAsync(topic)
+    End Sub
+End Class

@@ -1,0 +1,66 @@
+Imports System.Speech.Synthesis
+
+''' <summary>
+''' Lesson "A Brief Introduction" to object orientation.
+''' One tab per slide, each with a heading, the lesson text and, where the slide has one, an
+''' example. The narration of a tab is the lesson text shown on it, chosen by the tab's caption.
+''' </summary>
+Public Class OO_Intro
+    ''' <summary>
+    ''' Replaced, never reused, whenever narration stops or restarts, so it always holds a live
+    ''' instance for the Pause and Dispose calls below.
+    ''' </summary>
+    Dim synth As New SpeechSynthesizer
+
+    Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
+        ' While muted, switching tabs neither stops nor starts narration.
+        If CheckBox1.Checked = False Then
+            Narrate()
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked = True Then
+            ' A fresh idle synthesizer replaces the stopped one, because Narrate and FormClosed
+            ' still call Pause and Dispose on this field.
+            synth.Pause()
+            synth.Dispose()
+            synth = New SpeechSynthesizer()
+        Else
+            ' Unticking replays the current tab's text from its beginning.
+            Narrate()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each Case must equal a TabPage's Text in the designer exactly; a renamed tab stays silent.
+    ''' </summary>
+    Private Sub Narrate()
+        Dim text As String = Nothing
+        Select Case TabControl1.SelectedTab.Text
+            Case "Introduction"
+                text = Label2.Text
+            Case "Defining a Class"
+                text = Label4.Text
+            Case "Constructors"
+                text = Label7.Text
+            Case "The Copy Constructor"
+                text = Label10.Text
+        End Select
+        If text IsNot Nothing Then
+            ' SpeakAsync would queue behind the previous tab's speech, so a new synthesizer
+            ' replaces the old one; the voice hint belongs to the instance and is set again.
+            synth.Pause()
+            synth.Dispose()
+            synth = New SpeechSynthesizer()
+            synth.SelectVoiceByHints(VoiceGender.Female)
+            synth.SpeakAsync(text)
+        End If
+    End Sub
+
+    Private Sub OO_Intro_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Stops any narration still playing when the window closes.
+        synth.Pause()
+        synth.Dispose()
+    End Sub
+End Class

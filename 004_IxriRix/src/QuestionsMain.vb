@@ -1,0 +1,3 @@
+Public Class QuestionsMain
+
+End Class
