@@ -190,6 +190,8 @@ Partial Public Class Form1
             Case "Function Overloading"
                 Dim Func As New Introducing_Structure_Into_Your_Programs.Form12
                 Func.Show()
+            Case "Avoiding Unnecessary Copying"
+                Object_Copying_Prob.Show()
 
 
         End Select

@@ -1581,7 +1581,7 @@ Partial Class Form1
         Me.AutocompleteMenu1.AllowsTabKey = True
         Me.AutocompleteMenu1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
         Me.AutocompleteMenu1.ImageList = Nothing
-        Me.AutocompleteMenu1.Items = New String() {"Introduction to Visual Studio", "Getting Started with Variables", "The Bitwise Operators", "Visual Studio", "Variables", "Bitwise Operators", "Scope of Variables", "Namespaces", "Arrays", "Getting Started with Arrays", "Character Arrays", "References", "Native C++ String Functions", "Array of Pointers", "Function Overloading", "Pointers", "Introduction to Pointers", "Getting Started with Pointers", "Functions", "Introduction to Functions", "Getting Started with Functions", "Exceptions", "Function Templates", "Templates for Functions", "Pointers to Functions", "Generic Functions", "Exception Handling"}
+        Me.AutocompleteMenu1.Items = New String() {"Introduction to Visual Studio", "Getting Started with Variables", "The Bitwise Operators", "Visual Studio", "Variables", "Bitwise Operators", "Scope of Variables", "Namespaces", "Arrays", "Getting Started with Arrays", "Character Arrays", "References", "Native C++ String Functions", "Array of Pointers", "Function Overloading", "Pointers", "Introduction to Pointers", "Getting Started with Pointers", "Functions", "Introduction to Functions", "Getting Started with Functions", "Exceptions", "Function Templates", "Templates for Functions", "Pointers to Functions", "Generic Functions", "Exception Handling", "Avoiding Unnecessary Copying"}
         Me.AutocompleteMenu1.TargetControlWrapper = Nothing
         '
         'ButtonX24

@@ -62,7 +62,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The culture is set on the UI thread before any other window is opened from here, so
         ' formatting done later on this thread follows en-GB.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-GB")
@@ -75,15 +75,23 @@ Partial Public Class Form1
         Panel8.Visible = False
         Panel5.Visible = False
         Panel7.Visible = False
+        ' Voice commands: the recognizer is started here, on the UI thread, so that recevent and
+        ' recfailevent are raised on it and may touch the panels.
+        Dim recognizer As New SpeechRecognitionEngine()
+        recognizer.LoadGrammar(New Grammar(New GrammarBuilder(New Choices("Begin", "One", "Nine"))))
+        AddHandler recognizer.SpeechRecognized, AddressOf recevent
+        AddHandler recognizer.SpeechRecognitionRejected, AddressOf recfailevent
+        recognizer.SetInputToDefaultAudioDevice()
+        recognizer.RecognizeAsync(RecognizeMode.Multiple)
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         drag = True  ' The form is now clickable for draging with the mouse pointer.
         ' This following routine is when the user hold the left mouse button on the Form .
         mousex = MousePosition.X - Me.Left ' most important for mouse drag of the form .
         mousey = MousePosition.Y - Me.Top  ' most important for mouse drag of the form .
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         ' This following routine is when the user move the mouse while holding the left mouse button on the Form .
         If drag Then ' this will only work while drag = true .
             ' Worked example: the form is at Left 100 and grabbed with the cursor at screen X 150,
@@ -93,7 +101,7 @@ Partial Public Class Form1
             Me.Left = MousePosition.X - mousex
         End If
     End Sub
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         ' Clearing drag here stops MouseMove from moving the form after the button is released.
         drag = False
     End Sub
