@@ -37,7 +37,8 @@ Public Class Part001Tests
             Dim tabs = Find(Of TabControl)(Open(i), "TabControl1")
             Dim said As New List(Of String)
             For t = 1 To tabs.TabCount - 1
-                said.Add(Assert.Single(Spoken(Sub() tabs.SelectedIndex = t)))
+                Dim index = t
+                said.Add(Assert.Single(Spoken(Sub() tabs.SelectedIndex = index)))
             Next
             Assert.Equal(said.Count, said.Distinct().Count())
         Next
