@@ -137,6 +137,13 @@ Public Class MenuTests
     End Function
 
     <Fact>
+    Public Sub MagnifierStartsTheMagnifier()
+        Click(menu, "PulseButton1")
+        Click(menu, "PulseButton2")
+        Click(menu, "GlassButton17")
+    End Sub
+
+    <Fact>
     Public Sub SidebarOpensItsWindowsAndBackClosesIt()
         Click(menu, "PulseButton1")
         Click(menu, "PulseButton2")
