@@ -2,19 +2,11 @@
 ' makes it invisible; the animation itself (rendering) is left out.
 Namespace AnimatorNS
     Public Enum AnimationType
-        Custom
-        Rotate
         HorizSlide
         VertSlide
-        Scale
-        ScaleAndRotate
         HorizSlideAndRotate
-        ScaleAndHorizSlide
         Transparent
-        Leaf
         Mosaic
-        Particles
-        VertBlind
         HorizBlind
     End Enum
 

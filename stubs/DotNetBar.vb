@@ -5,10 +5,6 @@ Namespace DevComponents.DotNetBar
         BlueWithBackground
         Orange
         OrangeWithBackground
-        Office2007WithBackground
-        Flat
-        Blue
-        Magenta
         Office2010WithBackground
     End Enum
 
@@ -16,12 +12,6 @@ Namespace DevComponents.DotNetBar
         Office2010
         Metro
         StyleManagerControlled
-        Office2007
-        Office2003
-        OfficeXP
-        VS2005
-        Windows7
-        Office2000
     End Enum
 
     Public Class ButtonX
@@ -56,8 +46,6 @@ End Namespace
 Namespace DevComponents.DotNetBar.Controls
     Public Enum eScrollBarVisibility
         Never
-        Always
-        Auto
     End Enum
 
     Public Class PageSliderPage

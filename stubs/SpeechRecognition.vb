@@ -4,7 +4,6 @@
 ' recognition started.
 Namespace System.Speech.Recognition
     Public Enum RecognizeMode
-        [Single]
         Multiple
     End Enum
 
@@ -92,7 +91,7 @@ Namespace System.Speech.Recognition
                         If line Is Nothing Then Exit Do
                         Dim phrase = line.Trim()
                         context.Post(Sub(state) Recognize(phrase), Nothing)
-                    Loop While mode = RecognizeMode.Multiple
+                    Loop
                 End Sub)
             listener.IsBackground = True
             listener.Start()

@@ -2,10 +2,7 @@
 ' "speech: <text>" as a line to standard output; the other members do nothing more.
 Namespace System.Speech.Synthesis
     Public Enum VoiceGender
-        NotSet
-        Male
         Female
-        Neutral
     End Enum
 
     Public Class SpeechSynthesizer

@@ -104,11 +104,12 @@ Public Class MenuTests
             Click(menu, "Button2")
             Assert.Empty(Opened(before))
         Next
-        For Each topic In {"Avoiding Unnecessary Copying", "Visual Studio", "Variables", "Function Templates", "Namespaces"}
-            box.Text = topic
+        For Each topic In {("Avoiding Unnecessary Copying", "Object_Copying_Prob"), ("Visual Studio", "Ch1_1"), ("Variables", "Form1"),
+                           ("Function Templates", "Functions_4"), ("Namespaces", "Namespaces")}
+            box.Text = topic.Item1
             Dim before = OpenNow()
             Click(menu, "Button2")
-            Assert.Single(Opened(before))
+            Assert.Equal(topic.Item2, Assert.Single(Opened(before)).GetType().Name)
         Next
     End Sub
 

@@ -68,19 +68,6 @@ Public Class Part004LessonsATests
     End Sub
 
     <Theory>
-    <InlineData("Introduction to Visual Studio", "Ch1_1")>
-    <InlineData("Visual Studio", "Ch1_1")>
-    <InlineData("Namespaces", "Namespaces")>
-    <InlineData("Function Templates", "Functions_4")>
-    <InlineData("Templates for Functions", "Functions_4")>
-    Public Sub SearchTopicOpensTheLesson(topic As String, lesson As String)
-        ' The search box sits in the gear panel.
-        Dim menu = MenuWith("PulseButton2")
-        Find(Of TextBox)(menu, "TextBox1").Text = topic
-        Assert.Equal("IxriRix." & lesson, Opens(menu, "Button2").GetType().FullName)
-    End Sub
-
-    <Theory>
     <InlineData("GlassButton7", "GlassButton1 GlassButton1 GlassButton2 GlassButton1 GlassButton2", "Calc_4", "Calculations in C++", "GlassButton1 GlassButton2")>
     <InlineData("GlassButton8", "GlassButton1", "Calc_7", "Calculating in C++", "GlassButton1 GlassButton2 GlassButton3 GlassButton4")>
     Public Sub CalcChainEndsOnItsLastPage(menuButton As String, path As String, lesson As String, title As String, pages As String)

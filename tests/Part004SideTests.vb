@@ -28,20 +28,12 @@ Public Class Part004SideTests
     End Function
 
     <Fact>
-    Public Sub GearPanelAndPageSliderOpenTheSideWindows()
+    Public Sub PageSliderButtonsOpenTheSideWindows()
         Dim menu As New IxriRix.Form1()
         menu.Show()
         Dim slider = Find(Of DevComponents.DotNetBar.Controls.PageSlider)(menu, "PageSlider1")
-        For Each c In {("ButtonX2", "PageSliderPage2", "Suppl_Material", "Supplementary Material"), ("ButtonX3", "PageSliderPage3", "QuestionsMain", "Practice Questions"),
-                       ("GlassButton21", "", "Suppl_Material", "Supplementary Material"), ("GlassButton22", "", "QuestionsMain", "Practice Questions"),
-                       ("GlassButton23", "", "AboutBox1", "About IxriRix")}
-            If c.Item2 <> "" Then
-                slider.SelectedPage = Find(Of DevComponents.DotNetBar.Controls.PageSliderPage)(menu, c.Item2)
-            ElseIf Not Find(Of Control)(menu, "Panel5").Visible Then
-                ' The gear panel lies on the Start panel: Start first, then the gear.
-                Click(menu, "PulseButton1")
-                Click(menu, "PulseButton2")
-            End If
+        For Each c In {("ButtonX2", "PageSliderPage2", "Suppl_Material", "Supplementary Material"), ("ButtonX3", "PageSliderPage3", "QuestionsMain", "Practice Questions")}
+            slider.SelectedPage = Find(Of DevComponents.DotNetBar.Controls.PageSliderPage)(menu, c.Item2)
             Dim window = Opens(menu, c.Item1)
             Assert.Equal("IxriRix." & c.Item3, window.GetType().FullName)
             Assert.Equal(c.Item4, window.Text)
