@@ -14,6 +14,10 @@ Public Class Form4
         PictureBox1.Visible = False
     End Sub
 
+    Private Sub Form4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        synth.Dispose()
+    End Sub
+
     Private Sub GlassButton2_Click(sender As Object, e As EventArgs) Handles GlassButton2.Click
         ' The synthesizer is disposed and never recreated, so this form cannot speak again.
         synth.Pause()
