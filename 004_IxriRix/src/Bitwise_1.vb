@@ -42,7 +42,7 @@ Public Class Bitwise_1
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
-            synth.SpeakAsync("Hence, the result is 00000100, which is 8 in 8-bit binary. Now we’ll do the same for two characters. Characters, as you know are represented in binary by converting their ASCII codes to binary. If you don’t know the ASCII system, please refer to it in the Supplementary Material. We’ll do A and E, which is basically 65 and 69.")
+            synth.SpeakAsync("Hence, the result is 00000100, which is 4 in 8-bit binary. Now we’ll do the same for two characters. Characters, as you know are represented in binary by converting their ASCII codes to binary. If you don’t know the ASCII system, please refer to it in the Supplementary Material. We’ll do A and E, which is basically 65 and 69.")
 
         ElseIf TabControl1.SelectedTab.Text = "Using the Bitwise AND" Then
 
