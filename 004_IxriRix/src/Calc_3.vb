@@ -43,4 +43,8 @@ Public Class Calc_3
         synth.Pause()
         synth.Dispose()
     End Sub
+
+    Private Sub Calc_3_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class
