@@ -14,4 +14,7 @@ Public Class Calc_6
         ' SpeakAsync returns immediately, so the form shows while the text is read.
         synth.SpeakAsync("Only variables of the same type can be added. By now, you might have done stuff like 12.48 over 4 in C++ and got the right answer. But here, 12.48 is a float variable, but 4 is a short int. Hence, the compiler automatically converts 4 to a float (as 4.0F) This is called implicit type conversion, where the compiler automatically converts the datatypes for you.")
     End Sub
+    Private Sub Calc_6_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class
