@@ -19,6 +19,9 @@ Namespace System.Speech.Synthesis
         Public Sub Pause()
         End Sub
 
+        Public Sub SpeakAsyncCancelAll()
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class

@@ -55,4 +55,9 @@ Public Class EnumCLR
             synth.SpeakAsync("Enumerations can also represent flags or status bits for something. Most hardware storage devices use status bits or flags to record events of some type. If you define an enumeration to represent flags then you need to use attributes. These are additional pieces of info that you add to statements to instruct the compiler to modify the code in some way. Shown is how you define an enum with flags. The Flags attribute tells the compiler that the constants are single bit values. It also tells the compiler to treat a variable of type Flags as a collection of flag bits rather than a single value.")
         End If
     End Sub
+
+    Private Sub EnumCLR_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        synth.SpeakAsyncCancelAll()
+        synth.Dispose()
+    End Sub
 End Class
