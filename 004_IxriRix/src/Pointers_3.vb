@@ -55,14 +55,17 @@ Public Class Pointers_3
             selected = TabControl1.SelectedTab.Text
 
             If selected = "Pointers and Constants" Then
+                synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("In our previous example of ordinal numbers, it would be preferable if we protected the array of pointers from being modified. Let’s look at our array of pointers again. As we saw, when we initialize each pointer to something, it is stored as an array of const char, which means the value cannot be changed. Star words of 0 is already First, and is an array of const char. It makes sense to avoid these crashes, and you can do that by making the pointers constant.")
             ElseIf selected = "Pointers to Constants Contd." Then
+                synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("To make an array of pointers to constants, you simply use the const keyword as shown. If you now attempt to change these strings, the compiler will flag it as an error. However, you could still write the code shown. Now both these pointers point to the same string. Note that here we are not changing the values being pointed to – we are simply changing what the pointers point to. It only makes sense now that we also forbid this kind of change as well – and that can be done with constant pointers.")
             ElseIf selected = "Constant Pointers" Then
+                synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("To make sure that the pointers don’t change what they point to, we can make the pointers constant. Hence we again modify our declaration as shown. Here, each pointer is also constant, which means what they point to can also not be changed. Hence, we have three situations of using const with pointers, and we’ll now summarize that.")
