@@ -8,6 +8,11 @@ Public Class Scope_1
         synth.SelectVoiceByHints(VoiceGender.Female)
     End Sub
 
+    Private Sub Scope_1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.SpeakAsyncCancelAll()
+        synth.Dispose()
+    End Sub
+
     Private Sub TabControl1_Selected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
 
         ' Topics are matched on the tab captions, so renaming a tab in the designer silently stops
