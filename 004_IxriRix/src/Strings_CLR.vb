@@ -17,9 +17,9 @@ Public Class Strings_CLR
             ' through with no Case Else and stays silent.
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
-                    ' Pause halts any SpeakAsync still playing before Dispose; the disposed object
-                    ' cannot be reused, so a fresh one is created.
-                    synth.Pause()
+                    ' SpeakAsyncCancelAll stops any SpeakAsync still playing or queued before Dispose;
+                    ' the disposed object cannot be reused, so a fresh one is created.
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     ' A new synthesizer starts with the default voice, so the female hint must be
@@ -29,19 +29,19 @@ Public Class Strings_CLR
                     ' together or unmuting will read different words.
                     synth.SpeakAsync("You’ve already seen strings in the C L R and how to initialize them. In this section, we’ll see what we can do with strings in the C L R – trimming, searching and more. Working with strings in the CLR is fairly easy, so we won’t provide a lot of code samples – but enough to make sure you understand. We'll first look at how to join strings. This can be done by simply using the + operator as shown.")
                 Case "Joining Strings"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("You can also combine a string and a character, but the result depends on the type of the character. String objects cannot be changed as such. Operations which appear to modify String objects simply create new String objects. You also have a Join function in the String class if you want to join a series of strings stored in an array into a single string with separators.")
                 Case "The Trim Function"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The Trim function when used with no parameters removes all the spaces from the beginning and ending of a string. For example, if S T R is a String hat variable, then S T R Trim will remove all the space at the beginning and ending. You can also specify which characters to trim out.")
                 Case "Trimming and Padding"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -56,7 +56,7 @@ Public Class Strings_CLR
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked Then
-            synth.Pause()
+            synth.SpeakAsyncCancelAll()
             synth.Dispose()
             ' No voice hint here, because any later narration replaces this instance before
             ' speaking.
@@ -65,25 +65,25 @@ Public Class Strings_CLR
             ' Same captions and texts as TabControl1_Selected; both lists must change together.
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("You’ve already seen strings in the C L R and how to initialize them. In this section, we’ll see what we can do with strings in the C L R – trimming, searching and more. Working with strings in the CLR is fairly easy, so we won’t provide a lot of code samples – but enough to make sure you understand. We'll first look at how to join strings. This can be done by simply using the + operator as shown.")
                 Case "Joining Strings"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("You can also combine a string and a character, but the result depends on the type of the character. String objects cannot be changed as such. Operations which appear to modify String objects simply create new String objects. You also have a Join function in the String class if you want to join a series of strings stored in an array into a single string with separators.")
                 Case "The Trim Function"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The Trim function when used with no parameters removes all the spaces from the beginning and ending of a string. For example, if S T R is a String hat variable, then S T R Trim will remove all the space at the beginning and ending. You can also specify which characters to trim out.")
                 Case "Trimming and Padding"
-                    synth.Pause()
+                    synth.SpeakAsyncCancelAll()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -93,10 +93,10 @@ Public Class Strings_CLR
     End Sub
 
     ''' <summary>
-    ''' Pause first, so queued speech stops before the synthesizer is released.
+    ''' Cancel first, so queued speech stops before the synthesizer is released.
     ''' </summary>
     Private Sub Strings_CLR_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
+        synth.SpeakAsyncCancelAll()
         synth.Dispose()
     End Sub
 End Class
