@@ -26,7 +26,6 @@ Public Class Form1
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             ' No voice is selected here. Every branch that speaks calls SelectVoiceByHints on its
             ' own new instance before SpeakAsync.
@@ -36,7 +35,6 @@ Public Class Form1
             ' Branches match on the tab's Text, which must equal the TabPage.Text set in the
             ' designer. Renaming a tab without changing this string silences its narration.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -46,7 +44,6 @@ Public Class Form1
                                  "This is a tedious task, and it is also difficult to remember the names of each variable. " & _
                                  "C++ provides a natural way to deal with such a problem. The solution lies in using Arrays.")
             ElseIf TabControl1.SelectedTab.Text = "Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -57,7 +54,6 @@ Public Class Form1
                                  "Here is a basic structure of an array. " & _
                                  "To refer to a particular array element, you write the array name followed by the index value with in square brackets.")
             ElseIf TabControl1.SelectedTab.Text = "Declaring Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -65,7 +61,6 @@ Public Class Form1
                                  "Arrays are declared in the same manner as a normal variable is declared, but here you have to mention the number of elements in the array, within square brackets immediately after the array name. " & _
                                  "Here is a code sample showing you how to use arrays.")
             ElseIf TabControl1.SelectedTab.Text = "Initializing Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -95,9 +90,7 @@ Public Class Form1
         ' When muted, nothing is spoken, and the synthesizer left by the mute handler stays idle.
         If CheckBox1.Checked Then Exit Sub
         If TabControl1.SelectedTab.Text = "Introduction" Then
-            ' Pause is called before Dispose to halt audio that is still playing before the
-            ' instance is thrown away.
-            synth.Pause()
+            ' Dispose halts audio that is still playing as the instance is thrown away.
             synth.Dispose()
             synth = New Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -107,7 +100,6 @@ Public Class Form1
                              "This is a tedious task, and it is also difficult to remember the names of each variable. " & _
                              "C++ provides a natural way to deal with such a problem. The solution lies in using Arrays.")
         ElseIf TabControl1.SelectedTab.Text = "Arrays" Then
-            synth.Pause()
             synth.Dispose()
             synth = New Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -118,7 +110,6 @@ Public Class Form1
                              "Here is a basic structure of an array. " & _
                              "To refer to a particular array element, you write the array name followed by the index value with in square brackets.")
         ElseIf TabControl1.SelectedTab.Text = "Declaring Arrays" Then
-            synth.Pause()
             synth.Dispose()
             synth = New Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -126,7 +117,6 @@ Public Class Form1
                              "Arrays are declared in the same manner as a normal variable is declared, but here you have to mention the number of elements in the array, within square brackets immediately after the array name. " & _
                              "Here is a code sample showing you how to use arrays.")
         ElseIf TabControl1.SelectedTab.Text = "Initializing Arrays" Then
-            synth.Pause()
             synth.Dispose()
             synth = New Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)

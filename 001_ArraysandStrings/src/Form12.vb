@@ -31,7 +31,6 @@ Public Class Form12
         If (CheckBox1.Checked) Then
             ' Disposing stops the speech in progress. A disposed synthesizer cannot be reused, so
             ' a fresh one takes its place.
-            synth.Pause()
             synth.Dispose()
             ' This instance has no voice hint. That is harmless because every speaking branch
             ' rebuilds the synthesizer and sets the hint before calling SpeakAsync.
@@ -41,7 +40,6 @@ Public Class Form12
             ' TabPage.Text values in the designer exactly. A renamed tab silently loses its
             ' narration. The Welcome tab has no branch, so unmuting on it stays silent.
             If (TabControl1.SelectedTab.Text = "Introduction") Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -49,31 +47,26 @@ Public Class Form12
                 ' unmuting and tab switching say the same thing.
                 synth.SpeakAsync("Using References. A reference appears to be similar to a pointer in many aspects, but they are not the same thing at all. The real importance of references becomes apparent only when you explore their use with functions, particularly in the context of object-oriented programming. As you will see later, references provide some extraordinarily powerful facilities, and in some contexts enable you to achieve results that would be impossible without them.")
             ElseIf (TabControl1.SelectedTab.Text = "References") Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("References are of two kinds, Lvalue reference and Rvalue reference.Essentially, a reference is a name that can be used as an alias for something else. An lvalue reference is an alias for another variable; it is called an lvalue reference because it refers to a persistent storage location that can appear on the left of an assignment operation.An rvalue reference can be used as an alias for a variable, just like an lvalue reference, but it differs from an lvalue reference in that it can also reference an rvalue, which is a temporary value that is essentially transient.")
             ElseIf (TabControl1.SelectedTab.Text = "Lvalue References") Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Lvalue References. Suppose that you have declared a variable as follows, You can declare an lvalue reference for this variable using the following declaration statement. The ampersand following the type name long and preceding the variable name rnumber , indicates that an lvalue reference is being declared, and that the variable name it represents, number , is specified as the initializing value following the equals sign; therefore, the variable rnumber is of type ‘reference to long’. You can now use the reference in place of the original variable name. For example, this statement, has the effect of incrementing the variable number by 10.")
             ElseIf (TabControl1.SelectedTab.Text = "Lvalue References (contd.)") Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("The literal 5 is constant and cannot be changed. To protect the integrity of constant values, you must use a const reference. Now you can access the literal 5 through the refData reference. Because you declare refData as const, it cannot be used to change the value it references.")
             ElseIf (TabControl1.SelectedTab.Text = "Lvalue Reference-Pointer") Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Let’s contrast rnumber defined in the previous slides with the pointer pnumber, declared in this statement. This declares the pointer pnumber , and initializes it with the address of the variable number . This then allows the variable number to be incremented with a statement like this one. There is a significant distinction between using a pointer and using a reference. The pointer needs to be dereferenced, and whatever address it contains is used to access the variable to participate in the expression. With a reference, there is no need for de-referencing. In some ways, a reference is like a pointer that has already been dereferenced, although it can’t be changed to reference something else. An lvalue reference is the complete equivalent of the variable for which it is a reference.")
             ElseIf (TabControl1.SelectedTab.Text = "Rvalue References") Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -93,7 +86,6 @@ Public Class Form12
         If (TabControl1.SelectedTab.Text = "Introduction") Then
             ' Each branch first stops and discards the narration still playing, so switching tabs
             ' quickly never overlaps two voices.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             ' A fresh SpeechSynthesizer starts with the default voice, so the female hint has to
@@ -101,31 +93,26 @@ Public Class Form12
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Using References. A reference appears to be similar to a pointer in many aspects, but they are not the same thing at all. The real importance of references becomes apparent only when you explore their use with functions, particularly in the context of object-oriented programming. As you will see later, references provide some extraordinarily powerful facilities, and in some contexts enable you to achieve results that would be impossible without them.")
         ElseIf (TabControl1.SelectedTab.Text = "References") Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("References are of two kinds, Lvalue reference and Rvalue reference.Essentially, a reference is a name that can be used as an alias for something else. An lvalue reference is an alias for another variable; it is called an lvalue reference because it refers to a persistent storage location that can appear on the left of an assignment operation. An rvalue reference can be used as an alias for a variable, just like an lvalue reference, but it differs from an lvalue reference in that it can also reference an rvalue, which is a temporary value that is essentially transient.")
         ElseIf (TabControl1.SelectedTab.Text = "Lvalue References") Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Lvalue References. Suppose that you have declared a variable as follows, You can declare an lvalue reference for this variable using the following declaration statement. The ampersand following the type name long and preceding the variable name rnumber , indicates that an lvalue reference is being declared, and that the variable name it represents, number , is specified as the initializing value following the equals sign; therefore, the variable rnumber is of type ‘reference to long’. You can now use the reference in place of the original variable name. For example, this statement, has the effect of incrementing the variable number by 10.")
         ElseIf (TabControl1.SelectedTab.Text = "Lvalue References (contd.)") Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("The literal 5 is constant and cannot be changed. To protect the integrity of constant values, you must use a const reference. Now you can access the literal 5 through the refData reference. Because you declare refData as const, it cannot be used to change the value it references.")
         ElseIf (TabControl1.SelectedTab.Text = "Lvalue Reference-Pointer") Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Let’s contrast rnumber defined in the previous slides with the pointer pnumber, declared in this statement. This declares the pointer pnumber , and initializes it with the address of the variable number . This then allows the variable number to be incremented with a statement like this one. There is a significant distinction between using a pointer and using a reference. The pointer needs to be dereferenced, and whatever address it contains is used to access the variable to participate in the expression. With a reference, there is no need for de-referencing. In some ways, a reference is like a pointer that has already been dereferenced, although it can’t be changed to reference something else. An lvalue reference is the complete equivalent of the variable for which it is a reference.")
         ElseIf (TabControl1.SelectedTab.Text = "Rvalue References") Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)

@@ -68,10 +68,9 @@ Public Class Form13
         ' Checking Mute stops and discards the current synthesizer. Unchecking it restarts
         ' narration for whichever tab is open.
         If CheckBox1.Checked = True Then
-            ' Pause halts any audio still playing. Dispose then releases the old instance, and the
+            ' Dispose halts any audio still playing and releases the old instance, and the
             ' replacement starts with no queued prompts and the default voice. That is why every
             ' branch that speaks selects the female voice again.
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
         Else
@@ -79,7 +78,6 @@ Public Class Form13
             ' silently stops its narration here and in TabControl1_Selected. The Welcome tab has
             ' no branch, so unmuting there speaks nothing.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -87,7 +85,6 @@ Public Class Form13
                 ' the narration plays.
                 synth.SpeakAsync("The standard library provides the cstring header that contains functions that operate on null-terminated strings. These are a set of functions that are specified to the C++ standard.")
             ElseIf TabControl1.SelectedTab.Text = "Length of String" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -96,25 +93,21 @@ Public Class Form13
                 ' so the synthesizer says them the intended way.
                 synth.SpeakAsync("Finding the length of a string. The s t r len function returns the length of the argument string of type care* as a value of type size_t. The type size_t is an implementation-defined type that corresponds to an unsigned integer type that is used generally to represent the lengths of sequences of various kinds. The w c s len function does the same thing for strings of type w care_t*. Here is an example to show you how to use s t r len. Both s t r len and w c s len find the length by looking for the null at the end. If there isn’t one, the functions will happily continue beyond the end of the string, checking throughout memory in the hope of finding a null. For this reason, these functions represent a security risk when you are working with data from an untrusted external source. In this situation you can use the s t r n len and w c s n len functions.")
             ElseIf TabControl1.SelectedTab.Text = "Joining Strings" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("Joining two null-terminated strings. The s t r cat function concatenates two null - terminated strings. The string specified by the second argument is appended to the string specified by the first argument. The w c s cat function concatenates wide-character strings, but otherwise works exactly the same as the s t r cat function. Here is an example to show you how to use the s t r cat function.")
             ElseIf TabControl1.SelectedTab.Text = "Copying Strings" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("Copying Null-Terminated Strings. The standard library function strcpy() copies a string from a source location to a destination. The first argument is a pointer to the destination location, and the second argument is a pointer to the source string; both arguments are of type care*. The function returns a pointer to the destination string. Here’s an example of how you use it.")
             ElseIf TabControl1.SelectedTab.Text = "Comparing Strings" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("Comparing two null-terminated strings. The strcmp() function compares two null - terminated strings that you specify by arguments that are pointers of type care*. The function returns a value of type int that is less than zero, zero, or greater than 0, depending on whether the string pointed to by the first argument is less than, equal to, or greater than the string pointed to by the second argument. Here’s an example. Comparing the strings works by comparing the character codes of successive pairs of corresponding characters. The first pair of characters that are different determines whether the first string is less than or greater than the second string. Two strings are equal if they contain the same number of characters, and the corresponding characters are identical. The wcscmp() function is the wide - character string equivalent of strcmp().")
             ElseIf TabControl1.SelectedTab.Text = "Searching Strings" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -130,13 +123,11 @@ Public Class Form13
         ' Selecting Welcome matches no branch, so narration already playing keeps going rather
         ' than being cut off.
         If TabControl1.SelectedTab.Text = "Introduction" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("The standard library provides the cstring header that contains functions that operate on null-terminated strings. These are a set of functions that are specified to the C++ standard.")
         ElseIf TabControl1.SelectedTab.Text = "Length of String" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -144,25 +135,21 @@ Public Class Form13
             ' are written.
             synth.SpeakAsync("Finding the length of a string. The s t r len function returns the length of the argument string of type care* as a value of type size_t. The type size_t is an implementation-defined type that corresponds to an unsigned integer type that is used generally to represent the lengths of sequences of various kinds. The w c s len function does the same thing for strings of type w care_t*. Here is an example to show you how to use s t r len. Both s t r len and w c s len find the length by looking for the null at the end. If there isn’t one, the functions will happily continue beyond the end of the string, checking throughout memory in the hope of finding a null. For this reason, these functions represent a security risk when you are working with data from an untrusted external source. In this situation you can use the strnlen() and wcsnlen() functions.")
         ElseIf TabControl1.SelectedTab.Text = "Joining Strings" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("Joining two null-terminated strings. The s t r cat function concatenates two null - terminated strings. The string specified by the second argument is appended to the string specified by the first argument. The w c s cat function concatenates wide-character strings, but otherwise works exactly the same as the s t r cat function. Here is an example to show you how to use the s t r cat function.")
         ElseIf TabControl1.SelectedTab.Text = "Copying Strings" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("Copying Null-Terminated Strings. The standard library function strcpy() copies a string from a source location to a destination. The first argument is a pointer to the destination location, and the second argument is a pointer to the source string; both arguments are of type care*. The function returns a pointer to the destination string. Here’s an example of how you use it.")
         ElseIf TabControl1.SelectedTab.Text = "Comparing Strings" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("Comparing two null-terminated strings. The strcmp() function compares two null - terminated strings that you specify by arguments that are pointers of type care*. The function returns a value of type int that is less than zero, zero, or greater than 0, depending on whether the string pointed to by the first argument is less than, equal to, or greater than the string pointed to by the second argument. Here’s an example. Comparing the strings works by comparing the character codes of successive pairs of corresponding characters. The first pair of characters that are different determines whether the first string is less than or greater than the second string. Two strings are equal if they contain the same number of characters, and the corresponding characters are identical. The wcscmp() function is the wide - character string equivalent of strcmp().")
         ElseIf TabControl1.SelectedTab.Text = "Searching Strings" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)

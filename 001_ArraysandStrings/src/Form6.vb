@@ -35,10 +35,9 @@ Public Class Form6
         ' When muted, nothing is spoken.
         If CheckBox1.Checked Then Exit Sub
         If TabControl1.SelectedTab.Text = "Introduction" Then
-            ' Pause, Dispose, then a new synthesizer: this cuts off any prompt still queued from
+            ' Dispose, then a new synthesizer: this cuts off any prompt still queued from
             ' SpeakAsync, so two tabs' narrations never overlap. The disposed instance cannot be
             ' reused, hence the new one.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             ' The voice hint must be set on each new instance before SpeakAsync, or the prompt
@@ -48,37 +47,31 @@ Public Class Form6
             ' here must be made there too, or unmuting reads a different text than tab selection.
             synth.SpeakAsync("Character Arrays and String Handling. An array of type care is called a character array and is generally used to store a character string. A character string is a sequence of characters with a special character appended to indicate the end of the string. The string-terminating character indicates the end of the string. It is also called as the null character. Each character in a string occupies 1 byte. So, all together, a string requires a byte more than the total number of characters contained in the string.")
         ElseIf TabControl1.SelectedTab.Text = "Declaration and Initialization" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("You can declare a character array and initialize it with a string literal. The terminating null character is automatically supplied by the compiler. You can also let the compiler work out the length of an initialized array. Since the dimension is not specified, the compiler automatically allocates enough space.")
         ElseIf TabControl1.SelectedTab.Text = "Strings-Unicode Characters" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Strings Comprising Unicode Characters. Strings comprising Unicode characters can also be created, the characters in the string being of type wide care. The L prefix indicates that the string literal is a wide character string, so each character in the string, including the terminating null character, will occupy two bytes.")
         ElseIf TabControl1.SelectedTab.Text = "String Input" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("String Input. The iostream header file contains definitions of a number of functions for reading characters from the keyboard. Here we’ll see how to use the getline()and gets() functions. The getline() function reads a sequence of characters entered through the keyboard and stores it in a character array as a string terminated by null character. It is used in the following manner, Here is an example showing you how to program with strings.")
         ElseIf TabControl1.SelectedTab.Text = "String Input (contd.)" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("The gets() function accepts a string of characters entered at the keyboard and places them in the string variable mentioned with it.")
         ElseIf TabControl1.SelectedTab.Text = "Multidimensional Arrays" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Multidimensional Arrays. The arrays we define so far had only one index and are called as one-dimensional arrays. An array can have more than one index, which is called as a multidimensional array. Here is an example to help you understand the concept.")
         ElseIf TabControl1.SelectedTab.Text = "Initialization" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -92,49 +85,41 @@ Public Class Form6
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
         Else
             ' Same tab-title matching as TabControl1_Selected; the "Welcome!" tab again speaks
             ' nothing.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Character Arrays and String Handling. An array of type care is called a character array and is generally used to store a character string. A character string is a sequence of characters with a special character appended to indicate the end of the string. The string-terminating character indicates the end of the string. It is also called as the null character. Each character in a string occupies 1 byte. So, all together, a string requires a byte more than the total number of characters contained in the string.")
             ElseIf TabControl1.SelectedTab.Text = "Declaration and Initialization" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("You can declare a character array and initialize it with a string literal. The terminating null character is automatically supplied by the compiler. You can also let the compiler work out the length of an initialized array. Since the dimension is not specified, the compiler automatically allocates enough space.")
             ElseIf TabControl1.SelectedTab.Text = "Strings-Unicode Characters" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Strings Comprising Unicode Characters. Strings comprising Unicode characters can also be created, the characters in the string being of type wide char. The L prefix indicates that the string literal is a wide character string, so each character in the string, including the terminating null character, will occupy two bytes.")
             ElseIf TabControl1.SelectedTab.Text = "String Input" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("String Input. The iostream header file contains definitions of a number of functions for reading characters from the keyboard. Here we’ll see how to use the getline()and gets() functions. The getline() function reads a sequence of characters entered through the keyboard and stores it in a character array as a string terminated by null character. It is used in the following manner, Here is an example showing you how to program with strings.")
             ElseIf TabControl1.SelectedTab.Text = "String Input (contd.)" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("The gets() function accepts a string of characters entered at the keyboard and places them in the string variable mentioned with it.")
             ElseIf TabControl1.SelectedTab.Text = "Multidimensional Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Multidimensional Arrays. The arrays we define so far had only one index and are called as one-dimensional arrays. An array can have more than one index, which is called as a multidimensional array. Here is an example to help you understand the concept.")
             ElseIf TabControl1.SelectedTab.Text = "Initialization" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)

@@ -18,7 +18,6 @@ Public Class Form1
     End Sub
 
     Private Sub GlassButton2_Click(sender As Object, e As EventArgs) Handles GlassButton2.Click
-        synth.Pause()
         synth.Dispose()
         Me.Hide()
         ' A new Form4 each time: the default instance's synthesizer is disposed once it has been left.

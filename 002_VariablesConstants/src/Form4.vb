@@ -20,7 +20,6 @@ Public Class Form4
 
     Private Sub GlassButton2_Click(sender As Object, e As EventArgs) Handles GlassButton2.Click
         ' The synthesizer is disposed and never recreated, so this form cannot speak again.
-        synth.Pause()
         synth.Dispose()
         Me.Hide()
         Form5.Show()

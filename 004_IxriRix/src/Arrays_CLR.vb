@@ -24,11 +24,10 @@ Public Class Arrays_CLR
             Select Case TabControl1.SelectedTab.Text
                 Case "Beginning Arrays in the CLR"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
                     ' SpeakAsync queues prompts, so disposing and replacing the speaker is what
                     ' stops the previous slide's text. Without it, the new narration would wait
                     ' behind the old one.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     ' A fresh instance starts with the default voice, so the female hint must be
                     ' applied again after every replacement, before speaking.
@@ -39,8 +38,7 @@ Public Class Arrays_CLR
                                      "an array variable is always a tracking handle. Shown is the general declaration. You can specify the number of elements for the array with the G C new operator as shown.")
                 Case "Using CLR Arrays"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -48,8 +46,7 @@ Public Class Arrays_CLR
                     " You can use the for each loop to iterate through an array as shown.")
                 Case "Using CLR Arrays - 2"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -57,8 +54,7 @@ Public Class Arrays_CLR
                     "Since Clear is a static function defined in the Array class, you must call it with the class name. The first argument is the array. The second argument is the index of the first element to be cleared. The last argument is the number of elements to be cleared.")
                 Case "Sorting Arrays in the CLR"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -68,8 +64,7 @@ Public Class Arrays_CLR
                                      "suppose you had one array containing names of students and another containing their marks, you can sort them together so that the corresponding elements still remain the same. We’ll show this with an example.")
                 Case "Searching Arrays"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -100,8 +95,7 @@ Public Class Arrays_CLR
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()  'Pauses reading speech if it is currently being read.
-            synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+            synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
             ' No voice hint is set here, because this instance is always replaced again before
             ' anything is spoken.
             synth = New SpeechSynthesizer
@@ -112,8 +106,7 @@ Public Class Arrays_CLR
             Select Case TabControl1.SelectedTab.Text
                 Case "Beginning Arrays in the CLR"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt - in this case, the string specified in the parameters.
@@ -122,8 +115,7 @@ Public Class Arrays_CLR
                                      "an array variable is always a tracking handle. Shown is the general declaration. You can specify the number of elements for the array with the G C new operator as shown.")
                 Case "Using CLR Arrays"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -131,8 +123,7 @@ Public Class Arrays_CLR
                     " You can use the for each loop to iterate through an array as shown.")
                 Case "Using CLR Arrays - 2"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -140,8 +131,7 @@ Public Class Arrays_CLR
                     "Since Clear is a static function defined in the Array class, you must call it with the class name. The first argument is the array. The second argument is the index of the first element to be cleared. The last argument is the number of elements to be cleared.")
                 Case "Sorting Arrays in the CLR"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -151,8 +141,7 @@ Public Class Arrays_CLR
                                      "suppose you had one array containing names of students and another containing their marks, you can sort them together so that the corresponding elements still remain the same. We’ll show this with an example.")
                 Case "Searching Arrays"
                     'Frees the resources associated with the SpeechSynthesizer object and 'makes a new SpeechSynthesizer object.
-                    synth.Pause()  'Pauses reading speech if it is currently being read.
-                    synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+                    synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     'Asynchronously speaks a prompt.
@@ -167,7 +156,6 @@ Public Class Arrays_CLR
     ''' afterwards.
     ''' </summary>
     Private Sub Arrays_CLR_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()  'Pauses reading speech if it is currently being read.
-        synth.Dispose()  'Speech reading is paused and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
+        synth.Dispose()  'Speech reading is stopped and the SpeechSynthesizer is disposed. This has the effect of freeing all its resources.
     End Sub
 End Class

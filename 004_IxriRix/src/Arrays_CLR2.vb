@@ -18,7 +18,6 @@ Public Class Arrays_CLR2
                 Case "Multi-dimensional Arrays"
                     ' A fresh synthesizer for each slide drops whatever the old one was still
                     ' saying or had queued, rather than adding this narration after it.
-                    Me.synth.Pause()
                     Me.synth.Dispose()
                     Me.synth = New SpeechSynthesizer
                     ' A new instance starts with the default voice, so the female hint must be
@@ -27,13 +26,11 @@ Public Class Arrays_CLR2
                     Me.synth.SpeakAsync("You can create arrays of 2 or more dimensions. Shown is how you’d declare a 2D array. This creates a 2D array of 9 rows and 10 columns. For accessing an element in a 2D array, you specify the row and column separated by commas. You can create arrays of up to 32 dimensions in the CLR. In native C++, 2D arrays are simply arrays of arrays of 1 dimension.")
 
                 Case "Arrays of Arrays"
-                    Me.synth.Pause()
                     Me.synth.Dispose()
                     Me.synth = New SpeechSynthesizer
                     Me.synth.SelectVoiceByHints(VoiceGender.Female)
                     Me.synth.SpeakAsync("We mentioned earlier that in the CLR, we can have arrays of higher rank, but also choose to have arrays of arrays like native C++. Suppose you had to group children by their grades – A, B, C, D. You would first create an array of 4 elements where each element stores an array of names. Shown is how you do that. All the hats may make it look complicated, but it’s easy once you understand what’s happening. Each student has a name which will be stored in a variable of type String^. Now for each grade, you’ll have many students, so you need an array to hold the names.")
                 Case "Arrays of Arrays - 2"
-                    Me.synth.Pause()
                     Me.synth.Dispose()
                     Me.synth = New SpeechSynthesizer
                     Me.synth.SelectVoiceByHints(VoiceGender.Female)
@@ -46,7 +43,6 @@ Public Class Arrays_CLR2
         ' Muting disposes the synthesizer without creating a new one. Narration resumes only
         ' through the branch below or a tab change after unmuting.
         If Me.CheckBox1.Checked = True Then
-            Me.synth.Pause()
             Me.synth.Dispose()
             Exit Sub
         End If
@@ -54,20 +50,17 @@ Public Class Arrays_CLR2
         ' Unmuting restarts the current slide's narration from the beginning.
         Select Case Me.TabControl1.SelectedTab.Text
             Case "Multi-dimensional Arrays"
-                Me.synth.Pause()
                 Me.synth.Dispose()
                 Me.synth = New SpeechSynthesizer
                 Me.synth.SelectVoiceByHints(VoiceGender.Female)
                 Me.synth.SpeakAsync("You can create arrays of 2 or more dimensions. Shown is how you’d declare a 2D array. This creates a 2D array of 9 rows and 10 columns. For accessing an element in a 2D array, you specify the row and column separated by commas. You can create arrays of up to 32 dimensions in the CLR. In native C++, 2D arrays are simply arrays of arrays of 1 dimension.")
 
             Case "Arrays of Arrays"
-                Me.synth.Pause()
                 Me.synth.Dispose()
                 Me.synth = New SpeechSynthesizer
                 Me.synth.SelectVoiceByHints(VoiceGender.Female)
                 Me.synth.SpeakAsync("We mentioned earlier that in the CLR, we can have arrays of higher rank, but also choose to have arrays of arrays like native C++. Suppose you had to group children by their grades – A, B, C, D. You would first create an array of 4 elements where each element stores an array of names. Shown is how you do that. All the hats may make it look complicated, but it’s easy once you understand what’s happening. Each student has a name which will be stored in a variable of type String^. Now for each grade, you’ll have many students, so you need an array to hold the names.")
             Case "Arrays of Arrays - 2"
-                Me.synth.Pause()
                 Me.synth.Dispose()
                 Me.synth = New SpeechSynthesizer
                 Me.synth.SelectVoiceByHints(VoiceGender.Female)
@@ -78,7 +71,6 @@ Public Class Arrays_CLR2
 
     Private Sub Arrays_CLR2_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Stops narration so speech does not outlive the closed form.
-        Me.synth.Pause()
         Me.synth.Dispose()
     End Sub
 

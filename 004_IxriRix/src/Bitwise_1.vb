@@ -16,7 +16,6 @@ Public Class Bitwise_1
 
             ' The current synthesizer is discarded rather than reused, because SpeakAsync on one
             ' instance queues behind any speech still playing.
-            synth.Pause()
             ' A disposed synthesizer cannot speak again, so a new one must replace it before any
             ' further call.
             synth.Dispose()
@@ -30,7 +29,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise AND" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -38,7 +36,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise AND (Part 2)" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -46,7 +43,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "Using the Bitwise AND" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -54,7 +50,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise OR" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -62,7 +57,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise Exclusive OR" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -70,7 +64,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise NOT" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -78,7 +71,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise Shift Operators" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -86,7 +78,6 @@ Public Class Bitwise_1
 
         ElseIf TabControl1.SelectedTab.Text = "The Bitwise Shift Operators (Part 2)" Then
 
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
             synth.SelectVoiceByHints(VoiceGender.Female)

@@ -26,9 +26,8 @@ Public Class CLR_Part2
         ' silently stops its narration. Tabs with no branch here leave any narration that is
         ' already running.
         If TabControl1.SelectedTab.Text = "Working With Variables in CLR" Then
-            ' Pausing silences speech that is already in progress before the instance is disposed.
+            ' Disposing silences speech that is already in progress.
             ' A disposed synthesizer cannot be reused, so a new one is created.
-            synth.Pause()
             synth.Dispose()
 
             synth = New SpeechSynthesizer
@@ -43,7 +42,6 @@ Public Class CLR_Part2
                              "The last call to ReadLine function make sure that the console window stays and shows the output." + _
                              "")
         ElseIf TabControl1.SelectedTab.Text = "Output in the CLR" Then
-            synth.Pause()
             synth.Dispose()
 
             synth = New SpeechSynthesizer
@@ -57,7 +55,6 @@ Public Class CLR_Part2
                              "examples." + _
                              "")
         ElseIf TabControl1.SelectedTab.Text = "Formatting Output in the CLR" Then
-            synth.Pause()
             synth.Dispose()
 
             synth = New SpeechSynthesizer
@@ -71,7 +68,6 @@ Public Class CLR_Part2
                              "exchanged the order in which they are called, and changed the order of the arguments." + _
                              "")
         ElseIf TabControl1.SelectedTab.Text = "Formatting Output - Part 2" Then
-            synth.Pause()
             synth.Dispose()
 
             synth = New SpeechSynthesizer
@@ -86,7 +82,6 @@ Public Class CLR_Part2
                              "")
         ElseIf TabControl1.SelectedTab.Text = "Formatting Output - Part 3" Then
 
-            synth.Pause()
             synth.Dispose()
 
             synth = New SpeechSynthesizer
@@ -112,7 +107,6 @@ Public Class CLR_Part2
         Animator1.Hide(Panel1)
         Animator1.Show(Panel2)
 
-        synth.Pause()
         synth.Dispose()
 
         synth = New SpeechSynthesizer
@@ -130,7 +124,6 @@ Public Class CLR_Part2
         Animator1.Hide(Panel2)
         Animator1.Show(Panel3)
 
-        synth.Pause()
         synth.Dispose()
 
         synth = New SpeechSynthesizer

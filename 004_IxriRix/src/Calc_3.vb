@@ -40,7 +40,6 @@ Public Class Calc_3
         ' The form is only hidden, while the synthesizer is disposed.
         Me.Hide()
         Calc_4.Show()
-        synth.Pause()
         synth.Dispose()
     End Sub
 

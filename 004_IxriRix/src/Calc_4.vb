@@ -24,7 +24,6 @@ Public Class Calc_4
     End Sub
 
     Private Sub GlassButton2_Click(sender As Object, e As EventArgs) Handles GlassButton2.Click
-        synth.Pause()
         synth.Dispose()
         Me.Close()
     End Sub

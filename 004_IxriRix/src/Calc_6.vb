@@ -3,8 +3,7 @@ Imports System.Speech.Synthesis
 Public Class Calc_6
     Dim synth As SpeechSynthesizer = New SpeechSynthesizer()
     Private Sub GlassButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton1.Click
-        ' Pause halts audio still playing from SpeakAsync before the synthesizer is disposed.
-        synth.Pause()
+        ' Dispose halts audio still playing from SpeakAsync.
         synth.Dispose()
         Me.Hide()
         Calc_7.Show()

@@ -26,7 +26,6 @@ Public Class Calc_7
     End Sub
 
     Private Sub GlassButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton4.Click
-        synth.Pause()
         synth.Dispose()
         Me.Close()
     End Sub
@@ -38,7 +37,6 @@ Public Class Calc_7
     Private Sub ShowPage(ByVal current As Panel, ByVal following As Panel, ByVal topic As String)
         current.Visible = False
         following.Visible = True
-        synth.Pause()
         synth.Dispose()
         synth = New SpeechSynthesizer()
         synth.SelectVoiceByHints(VoiceGender.Female)

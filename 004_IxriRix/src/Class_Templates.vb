@@ -2,7 +2,7 @@ Imports System.Speech.Synthesis
 Public Class Class_Templates
 
     ''' <summary>
-    ''' The synthesizer is never reused once stopped. Each handler pauses it, disposes it and
+    ''' The synthesizer is never reused once stopped. Each handler disposes it and
     ''' assigns a fresh one, so later calls always find an undisposed instance.
     ''' </summary>
     Dim synth As New SpeechSynthesizer
@@ -29,7 +29,6 @@ Public Class Class_Templates
     ''' Nothing replaces the synthesizer here, so it stays disposed after the form closes.
     ''' </summary>
     Private Sub Class_Templates_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -42,7 +41,6 @@ Public Class Class_Templates
         If CheckBox1.Checked = False Then
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
-                    Call synth.Pause()
                     Call synth.Dispose()
                     synth = New SpeechSynthesizer
                     ' A new instance does not keep the earlier voice choice, so the hint is set
@@ -50,13 +48,11 @@ Public Class Class_Templates
                     Call synth.SelectVoiceByHints(VoiceGender.Female)
                     Call synth.SpeakAsync("This part should be pretty easy for you – now that you know function templates. Class templates are to classes as function templates are to functions. The concept is exactly the same. When you define the class template, you specify type parameters in angular brackets just as in function templates. Like in function templates, you can instantiate a template – it’s the process of creating a class from a template.")
                 Case "Multiple Type Parameters"
-                    Call synth.Pause()
                     Call synth.Dispose()
                     synth = New SpeechSynthesizer
                     Call synth.SelectVoiceByHints(VoiceGender.Female)
                     Call synth.SpeakAsync("A class template need not have only one type parameter. You can have class templates with multiple parameters. Further, not all of these need to be type parameters.You can have a mix of type parameters and parameters that require constants or literals to be substituted in the class definition. We’ll modify our earlier template to let the user choose the size.")
                 Case "Templates for Function Objects"
-                    Call synth.Pause()
                     Call synth.Dispose()
                     synth = New SpeechSynthesizer
                     Call synth.SelectVoiceByHints(VoiceGender.Female)
@@ -71,7 +67,6 @@ Public Class Class_Templates
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            Call synth.Pause()
             Call synth.Dispose()
             synth = New SpeechSynthesizer
         Else
@@ -79,19 +74,16 @@ Public Class Class_Templates
                 ' These texts repeat those in TabControl1_Selected and must be edited in both
                 ' places.
                 Case "Introduction"
-                    Call synth.Pause()
                     Call synth.Dispose()
                     synth = New SpeechSynthesizer
                     Call synth.SelectVoiceByHints(VoiceGender.Female)
                     Call synth.SpeakAsync("This part should be pretty easy for you – now that you know function templates. Class templates are to classes as function templates are to functions. The concept is exactly the same. When you define the class template, you specify type parameters in angular brackets just as in function templates. Like in function templates, you can instantiate a template – it’s the process of creating a class from a template.")
                 Case "Multiple Type Parameters"
-                    Call synth.Pause()
                     Call synth.Dispose()
                     synth = New SpeechSynthesizer
                     Call synth.SelectVoiceByHints(VoiceGender.Female)
                     Call synth.SpeakAsync("A class template need not have only one type parameter. You can have class templates with multiple parameters. Further, not all of these need to be type parameters.You can have a mix of type parameters and parameters that require constants or literals to be substituted in the class definition. We’ll modify our earlier template to let the user choose the size.")
                 Case "Templates for Function Objects"
-                    Call synth.Pause()
                     Call synth.Dispose()
                     synth = New SpeechSynthesizer
                     Call synth.SelectVoiceByHints(VoiceGender.Female)

@@ -34,9 +34,8 @@ Public Class Copy_Constructor
 
     ' Event Handler for the forms Closing Event
     Private Sub Copy_Constructor_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Pause halts audio output before the synthesizer is released, so narration does not carry
+        ' Dispose halts audio output as the synthesizer is released, so narration does not carry
         ' on after the window closes.
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -55,7 +54,6 @@ Public Class Copy_Constructor
 
                 ' SpeakAsync queues prompts, so reusing the old synthesizer would make this
                 ' narration wait behind the previous one. A new instance starts it at once.
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -70,7 +68,6 @@ Public Class Copy_Constructor
 
             ElseIf strSelectedTabText = "Making a Copy Constructor" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -83,7 +80,6 @@ Public Class Copy_Constructor
 
             ElseIf strSelectedTabText = "Pitfall" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -96,7 +92,6 @@ Public Class Copy_Constructor
 
             ElseIf strSelectedTabText = "Solution to Pitfall" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -113,7 +108,6 @@ Public Class Copy_Constructor
         ' Muting swaps in a fresh synthesizer with no voice hint. Every unmute path creates
         ' another one before speaking, so that instance is never used to speak.
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer()
         Else
@@ -123,7 +117,6 @@ Public Class Copy_Constructor
 
             If strSelectedTabText = "Introduction" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -136,7 +129,6 @@ Public Class Copy_Constructor
 
             ElseIf strSelectedTabText = "Making a Copy Constructor" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -149,7 +141,6 @@ Public Class Copy_Constructor
 
             ElseIf strSelectedTabText = "Pitfall" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -162,7 +153,6 @@ Public Class Copy_Constructor
 
             ElseIf strSelectedTabText = "Solution to Pitfall" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New System.Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)

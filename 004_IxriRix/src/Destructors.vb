@@ -5,7 +5,6 @@ Public Class Destructors
     Dim synth As New SpeechSynthesizer
 
     Private Sub Destructors_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -18,9 +17,8 @@ Public Class Destructors
             Select Case TabControl1.SelectedTab.Text
 
                 Case "Introduction"
-                    ' The old synthesizer is paused and disposed, and a fresh one is created, so
+                    ' The old synthesizer is disposed, and a fresh one is created, so
                     ' switching tabs cuts off the previous topic instead of queuing behind it.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     ' A new instance starts with the default voice, so the female hint has to be
@@ -28,7 +26,6 @@ Public Class Destructors
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("A destructor is a function that releases the resources used by an object once it goes out of scope or is no longer used. A destructor is a member function with the same name as the class preceded by a tilda sign. The destructor takes no arguments and doesn’t return any value, so you should not specify either. When you don’t specify a destructor explicitly, the default destructor is called. However, the default destructor doesn’t delete objects which are created using the new keyword. For such objects, you need to define your own destructor and use the delete keyword.")
                 Case "Destructors for Dynamically Allocated Objects"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -43,7 +40,6 @@ Public Class Destructors
         ' Muting swaps in an idle synthesizer without setting a voice; the tab handlers set the
         ' voice again before speaking.
         If CheckBox1.Checked Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
         Else
@@ -52,13 +48,11 @@ Public Class Destructors
             Select Case TabControl1.SelectedTab.Text
 
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("A destructor is a function that releases the resources used by an object once it goes out of scope or is no longer used. A destructor is a member function with the same name as the class preceded by a tilda sign. The destructor takes no arguments and doesn’t return any value, so you should not specify either. When you don’t specify a destructor explicitly, the default destructor is called. However, the default destructor doesn’t delete objects which are created using the new keyword. For such objects, you need to define your own destructor and use the delete keyword.")
                 Case "Destructors for Dynamically Allocated Objects"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)

@@ -13,9 +13,8 @@ Public Class DynamicAllocation_CLR
                     ' Each branch throws away the current synthesizer before speaking. SpeakAsync
                     ' queues behind any unfinished prompt, so a fresh instance keeps the new tab
                     ' from waiting for the old narration.
-                    synth.Pause()
                     ' A disposed synthesizer cannot be reused, so the field must be reassigned
-                    ' before SpeakAsync or any later Pause.
+                    ' before SpeakAsync or any later Dispose.
                     synth.Dispose()
                     'Instantiate a Speech synthesizer
                     synth = New SpeechSynthesizer()
@@ -31,7 +30,6 @@ Public Class DynamicAllocation_CLR
                 ' copies together.
                 Case "Tracking Handles"
                     'Instantiate New instance of speech Synthesizer
-                    synth.Pause()
                     synth.Dispose()
 
                     synth = New SpeechSynthesizer()
@@ -45,7 +43,6 @@ Public Class DynamicAllocation_CLR
                 ' copies together.
                 Case "Creating Tracking Handles"
                     'Instantiate New instance of speech Synthesizer
-                    synth.Pause()
                     synth.Dispose()
 
                     synth = New SpeechSynthesizer()
@@ -66,10 +63,9 @@ Public Class DynamicAllocation_CLR
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             ' A live instance is kept even when muted, because the unmute branch and FormClosed
-            ' call Pause and Dispose on this field. No voice hint is set here because unmuting
+            ' call Dispose on this field. No voice hint is set here because unmuting
             ' replaces this instance anyway.
             synth = New SpeechSynthesizer()
         Else
@@ -77,7 +73,6 @@ Public Class DynamicAllocation_CLR
             ' stay in step with both handlers.
             Select Case TabControl1.SelectedTab.Text
                 Case "Dynamic Memory Allocation in the CLR"
-                    synth.Pause()
                     synth.Dispose()
                     'Instantiate a Speech synthesizer
                     synth = New SpeechSynthesizer()
@@ -91,7 +86,6 @@ Public Class DynamicAllocation_CLR
 
                 Case "Tracking Handles"
                     'Instantiate New instance of speech Synthesizer
-                    synth.Pause()
                     synth.Dispose()
 
                     synth = New SpeechSynthesizer()
@@ -103,7 +97,6 @@ Public Class DynamicAllocation_CLR
 
                 Case "Creating Tracking Handles"
                     'Instantiate New instance of speech Synthesizer
-                    synth.Pause()
                     synth.Dispose()
 
                     synth = New SpeechSynthesizer()
@@ -122,7 +115,6 @@ Public Class DynamicAllocation_CLR
     ''' form has closed.
     ''' </summary>
     Private Sub DynamicAllocation_CLR_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 End Class

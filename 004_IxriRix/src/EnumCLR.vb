@@ -14,9 +14,8 @@ Public Class EnumCLR
         ' Branches match the designer's tab Text exactly, so renaming a tab caption silently drops
         ' its narration.
         If TabControl1.SelectedTab.Text = "Introduction" Then
-            ' Pausing, disposing and recreating silences the previous narration before the next
+            ' Disposing and recreating silences the previous narration before the next
             ' one starts; a disposed synthesizer cannot be reused, hence the new instance.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             ' Voice choice belongs to the instance, so it must be set again on each new
@@ -27,28 +26,24 @@ Public Class EnumCLR
             synth.SpeakAsync("Enumerations in C++ CLI are different from those in ISO IEC C++. Shown is how you declare an enumeration in CLR. This defines an enumeration type Season, and variables of this type can only take the 4 values defined. To make a new Season variable, you write the code shown. Note that we write enum class to define an enumeration. These two together make a keyword in C++/CLI. This means that the enumeration constants defined are objects, not simply values. By default, these are objects of type Int32, which means they hold a 32-bit integer value. But to use it as an integer, you must first cast it to type int.")
 
         ElseIf TabControl1.SelectedTab.Text = "Enum Example" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Since it is a class type, the declaration of Seasons is done at a global scope. To obtain the value that corresponds to Spring, you must explicitly cast it to an integer and then use it. As you can see from experimenting, the values start from 0. So Autumn is 0, Winter is 1, Spring is 2 and Summer is 3.")
 
         ElseIf TabControl1.SelectedTab.Text = "Specifying Types for Enum Constants" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("The constants in a CLR enumeration can be any of the datatypes shown. To specify the type for constants in an enumeration, you modify the declaration as shown. The first constant will have 0, and the successive constants will be assigned in ascending sequence. Here, you should cast it to char to get the value.")
 
         ElseIf TabControl1.SelectedTab.Text = "Specifying Values for Enum Constants" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Most of the time, you don’t want the default values for your enumeration constants. You can change the values they take, as shown by the examples. Note that the values which the constants have need not be unique. When a value is not specified, it starts counting from the last specified value. In the example, two has 2, three has 3, and so on. In the case of bool, all the constants should be given values.")
 
         ElseIf TabControl1.SelectedTab.Text = "Using Enums as Flags" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)

@@ -29,9 +29,8 @@ Public Class Functions_1
             ' drops its narration. The "Example" tab has no branch and stays silent.
             If TabName = "Introduction" Then
 
-                ' A disposed synthesizer cannot be reused, so the current speech is paused and
+                ' A disposed synthesizer cannot be reused, so the current speech is stopped and
                 ' discarded, and a new instance is created.
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -39,19 +38,16 @@ Public Class Functions_1
 
             ElseIf TabName = "Declaring Pointers to Functions" Then
 
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Say you had to create a pointer to a function that returns a double and take two integers as parameters. You would do this as shown. The parentheses for the name of the pointer are essential. Otherwise it would mean a function that returns a pointer to double. The general form of a declaration for a pointer to a function is shown.")
             ElseIf TabName = "Pointers to Functions as Arguments" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("You can pass pointers to functions to other functions. Since the pointer can be made to point to different functions with the same function signature, this is useful if you want to call different functions in different scenarios. We show this with an example.")
             ElseIf TabName = "Arrays of Pointers to Functions" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -65,7 +61,6 @@ Public Class Functions_1
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
         Else
@@ -77,7 +72,6 @@ Public Class Functions_1
     ''' Disposing here stops any narration still playing after the form closes.
     ''' </summary>
     Private Sub Functions_1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 End Class

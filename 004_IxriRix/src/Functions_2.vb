@@ -26,7 +26,6 @@ Public Class Functions_2
         End Select
         ' A disposed synthesizer cannot be reused, so the previous topic is stopped and a new
         ' instance speaks.
-        synth.Pause()
         synth.Dispose()
         synth = New SpeechSynthesizer()
         synth.SelectVoiceByHints(VoiceGender.Female)
@@ -38,7 +37,6 @@ Public Class Functions_2
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
         Else
@@ -48,7 +46,6 @@ Public Class Functions_2
 
     Private Sub Functions_2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This stops speech so it doesn't go on after the lesson window has closed.
-        synth.Pause()
         synth.Dispose()
     End Sub
 End Class

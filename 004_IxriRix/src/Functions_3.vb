@@ -24,10 +24,9 @@ Public Class Functions_3
 
             Case "Introduction"
 
-                ' Pausing and disposing the old synthesizer stops the previous tab's speech, so
+                ' Disposing the old synthesizer stops the previous tab's speech, so
                 ' two topics never overlap. A disposed synthesizer can't speak again, so a new one
                 ' is created next.
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -40,7 +39,6 @@ Public Class Functions_3
 
             Case "Throwing Exceptions"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -49,7 +47,6 @@ Public Class Functions_3
 
             Case "Exception Handling in the MFC"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -58,7 +55,6 @@ Public Class Functions_3
 
             Case "Handling Memory Allocation Errors"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -74,7 +70,6 @@ Public Class Functions_3
 
         ' Muting leaves synth disposed. Every branch below creates a new one before speaking.
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             Exit Sub
         End If
@@ -85,7 +80,6 @@ Public Class Functions_3
 
             Case "Introduction"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -94,7 +88,6 @@ Public Class Functions_3
 
             Case "Throwing Exceptions"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -103,7 +96,6 @@ Public Class Functions_3
 
             Case "Exception Handling in the MFC"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -112,7 +104,6 @@ Public Class Functions_3
 
             Case "Handling Memory Allocation Errors"
 
-                synth.Pause()
                 synth.Dispose()
 
                 synth = New Speech.Synthesis.SpeechSynthesizer
@@ -126,7 +117,6 @@ Public Class Functions_3
     'Function to stop synth on form close
     Private Sub Functions_3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This stops speech so it doesn't go on after the lesson window has closed.
-        synth.Pause()
         synth.Dispose()
     End Sub
 

@@ -16,8 +16,6 @@ Public Class Functions_5
     ''' </summary>
     Private Sub Functions_5_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'stop the speech synthesizer and clear all resources allocated to it
-        synth.Pause()
-        ' Pausing first stops audible output before the resources are released.
         synth.Dispose()
     End Sub
     ''' <summary>
@@ -36,8 +34,7 @@ Public Class Functions_5
             Select Case tabName
                 Case "Introduction"
                     'stop any speech in progress
-                    synth.Pause()
-                    ' The paused instance is never resumed. A new synthesizer is required because
+                    ' The stopped instance is never reused. A new synthesizer is required because
                     ' a disposed SpeechSynthesizer cannot be used again.
                     synth.Dispose()
 
@@ -64,7 +61,6 @@ Public Class Functions_5
                 ' SelectVoiceByHints must come before SpeakAsync, or the new instance speaks with
                 ' its default voice.
                 Case "Generic Functions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -86,7 +82,6 @@ Public Class Functions_5
                                      "done only in brief for now.")
                 ' Same sequence as above. Only the spoken text differs.
                 Case "Defining a Generic Function"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -100,7 +95,6 @@ Public Class Functions_5
                                      "return type.")
                 ' Same sequence as above. Only the spoken text differs.
                 Case "The IComparable Interface"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -116,7 +110,6 @@ Public Class Functions_5
                                      "argument.")
                 ' Same sequence as above. Only the spoken text differs.
                 Case "Restrictions of Generic Functions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -141,7 +134,6 @@ Public Class Functions_5
         'IF READER IS MUTED THEN
         If Me.CheckBox1.Checked = True Then
             'stop the speech synthesizer and clear all resources allocated to it
-            synth.Pause()
             ' Replaced straight after disposal so the field never holds a disposed object when a
             ' tab is selected next. No voice is chosen here, because every speaking branch selects
             ' one itself.
@@ -158,7 +150,6 @@ Public Class Functions_5
             Select Case tabName
                 Case "Introduction"
                     'stop any speech in progress
-                    synth.Pause()
                     synth.Dispose()
 
                     'recreate the object so it can be called.
@@ -181,7 +172,6 @@ Public Class Functions_5
                                      "is of type const wide character underscore T asterik, " & _
                                      "not String hat.")
                 Case "Generic Functions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -199,7 +189,6 @@ Public Class Functions_5
                                      "generic function are discussed later, and will be " & _
                                      "done only in brief for now.")
                 Case "Defining a Generic Function"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -212,7 +201,6 @@ Public Class Functions_5
                                      "part. The T after the Tcolon I Comparable part is the " & _
                                      "return type.")
                 Case "The IComparable Interface"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -227,7 +215,6 @@ Public Class Functions_5
                                      "if they are equal and positive if it is greater than the " & _
                                      "argument.")
                 Case "Restrictions of Generic Functions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)

@@ -16,7 +16,6 @@ Public Class Inheritance_1
     ''' Stops any narration still playing from SpeakAsync so it does not outlive the closed form.
     ''' </summary>
     Private Sub Inheritance_1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -34,7 +33,6 @@ Public Class Inheritance_1
                     ' SpeakAsync queues prompts behind anything still speaking. Disposing and
                     ' replacing the synthesizer drops the previous tab's speech, so the new tab is
                     ' read at once instead of after the old one ends.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     ' The voice choice belongs to the instance, so it has to be set again on every
@@ -47,7 +45,6 @@ Public Class Inheritance_1
                                      "C++ provides you with a way to approximate classes that are interrelated. " +
                                      "A candy box would have all the characteristics of a normal box, but a few of its own, too.")
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -61,7 +58,6 @@ Public Class Inheritance_1
 
 
                 Case "Deriving from a Base Class"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -69,7 +65,6 @@ Public Class Inheritance_1
                                      "These will have one extra data member – a pointer to a character to hold the contents of the box. " +
                                      "In the next tab we show how you would define this derived class.")
                 Case "The CCandyBox Class"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -77,7 +72,6 @@ Public Class Inheritance_1
                                      "In the string copy underscore S function, there are three arguments – the destination for the copy, " +
                                      "the length of the destination buffer and the source. We'll now show you a code sample to use this.")
                 Case "Access Control"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -95,17 +89,15 @@ Public Class Inheritance_1
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             ' A fresh, idle synthesizer is created rather than leaving the disposed one in the
-            ' field. FormClosed and the next unmute call Pause and Dispose on whatever is stored
+            ' field. FormClosed and the next unmute call Dispose on whatever is stored
             ' here.
             synth = New SpeechSynthesizer()
         Else
             ' Tab captions are matched the same way as in TabControl1_Selected.
             Select Case TabControl1.SelectedTab.Text
                 Case "Object Orientation Concept"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -116,7 +108,6 @@ Public Class Inheritance_1
                                      "C++ provides you with a way to approximate classes that are interrelated. " +
                                      "A candy box would have all the characteristics of a normal box, but a few of its own, too.")
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -130,7 +121,6 @@ Public Class Inheritance_1
 
 
                 Case "Deriving from a Base Class"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -138,7 +128,6 @@ Public Class Inheritance_1
                                      "These will have one extra data member – a pointer to a character to hold the contents of the box. " +
                                      "In the next tab we show how you would define this derived class.")
                 Case "The CCandyBox Class"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -146,7 +135,6 @@ Public Class Inheritance_1
                                      "In the string copy underscore S function, there are three arguments – the destination for the copy, " +
                                      "the length of the destination buffer and the source. We'll now show you a code sample to use this.")
                 Case "Access Control"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)

@@ -11,7 +11,6 @@ Public Class Multifile_1
     ''' Stops any narration still playing so it does not outlive the window.
     ''' </summary>
     Private Sub Multifile_1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
 
     End Sub
@@ -24,7 +23,6 @@ Public Class Multifile_1
                     ' The current synthesizer is stopped and replaced rather than reused, so
                     ' speech still queued from the previous tab does not keep playing once the new
                     ' text starts.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     ' A new SpeechSynthesizer starts with the default voice, so the female hint
@@ -34,19 +32,16 @@ Public Class Multifile_1
                     ' is read.
                     synth.SpeakAsync("Before you can write code to use the C Box class, you need to put everything together into a whole. This time, we'll take a different approach. We start by creating a Win 32 Console Application project, and checking the Empty Project option. You can now use Visual Studio to create a skeleton for our C Box class. Go to Class View in Visual Studio (you might find it in the View tab). Right click the project name and select Add Class. Now select C++ class in the right pane and press enter. You'll now get the Generic C++ Class Wizard as shown in the next tab.")
                 Case "The Generic Class Wizard"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("Fill in the Class name as C Box. Visual Studio should fill up the dot H file as Box dot H and dot C P P file as Box dot C P P. Leave the other fields as they are. In the real world, this is how you’ll code. All your classes will be made like this. The C P P file will contain the function definitions with the code.")
                 Case "The #pragma once Directive"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("If you click the arrow next to your project’s name in the Class View, you’ll see that C Box has been added. The header file starts with the line, hash pragma once. This preprocessor directive prevents the file from being included in the source code more than once. Usually, a class definition will be included in many files of a project since each file that references the name of a class will need access to its definition. If a header file itself has #include directives to other header files, then these header files can end up appearing multiple times in the source code. But having more than one definition of a class in a build is not allowed and hence will cause a compiler error. The hash pragma once directive will ensure this doesn’t happen.")
                 Case "Examining the box.cpp File"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -59,7 +54,6 @@ Public Class Multifile_1
         ' Muting swaps in a fresh, silent synthesizer. The voice is set again only when narration
         ' resumes.
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
         Else
@@ -67,25 +61,21 @@ Public Class Multifile_1
             ' those in TabControl1_Selected, and both copies must be kept identical.
             Select Case TabControl1.SelectedTab.Text
                 Case "Getting Started"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("Before you can write code to use the C Box class, you need to put everything together into a whole. This time, we'll take a different approach. We start by creating a Win 32 Console Application project, and checking the Empty Project option. You can now use Visual Studio to create a skeleton for our C Box class. Go to Class View in Visual Studio (you might find it in the View tab). Right click the project name and select Add Class. Now select C++ class in the right pane and press enter. You'll now get the Generic C++ Class Wizard as shown in the next tab.")
                 Case "The Generic Class Wizard"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("Fill in the Class name as C Box. Visual Studio should fill up the dot H file as Box dot H and dot C P P file as Box dot C P P. Leave the other fields as they are. In the real world, this is how you’ll code. All your classes will be made like this. The C P P file will contain the function definitions with the code.")
                 Case "The #pragma once Directive"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("If you click the arrow next to your project’s name in the Class View, you’ll see that C Box has been added. The header file starts with the line, hash pragma once. This preprocessor directive prevents the file from being included in the source code more than once. Usually, a class definition will be included in many files of a project since each file that references the name of a class will need access to its definition. If a header file itself has #include directives to other header files, then these header files can end up appearing multiple times in the source code. But having more than one definition of a class in a build is not allowed and hence will cause a compiler error. The hash pragma once directive will ensure this doesn’t happen.")
                 Case "Examining the box.cpp File"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)

@@ -22,7 +22,6 @@ Public Class Namespaces
         End Select
         ' A disposed synthesizer cannot be reused, so the previous topic is stopped and a new
         ' instance speaks.
-        synth.Pause()
         synth.Dispose()
         synth = New SpeechSynthesizer()
         synth.SelectVoiceByHints(VoiceGender.Female)

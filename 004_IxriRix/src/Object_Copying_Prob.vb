@@ -33,7 +33,6 @@ Public Class Object_Copying_Prob
     ''' form.
     ''' </summary>
     Private Sub Object_Copying_Prob_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -48,13 +47,11 @@ Public Class Object_Copying_Prob
 
             Select Case selectedtabtext
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("When objects are passed by value to a function, object copying is inevitable. When this is done, the copy constructor is called. Hence, the execution performance relies a lot on this class function. When a data member is dynamically allocated, the overhead from object copying can be considerable. We saw this in detail with the C Message class. But there are many cases where all this copying is not required. This reduces execution time. To achieve this, are value reference parameters can be used.")
                 Case "Rvalue Reference Parameters"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -75,20 +72,17 @@ Public Class Object_Copying_Prob
         If CheckBox1.Checked Then
             ' No new synthesizer is made until the box is unchecked, since tab changes do nothing
             ' while muted.
-            synth.Pause()
             synth.Dispose()
         Else
             Dim selectedtabtext As String = TabControl1.SelectedTab.Text
 
             Select Case selectedtabtext
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("When objects are passed by value to a function, object copying is inevitable. When this is done, the copy constructor is called. Hence, the execution performance relies a lot on this class function. When a data member is dynamically allocated, the overhead from object copying can be considerable. We saw this in detail with the C Message class. But there are many cases where all this copying is not required. This reduces execution time. To achieve this, are value reference parameters can be used.")
                 Case "Rvalue Reference Parameters"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)

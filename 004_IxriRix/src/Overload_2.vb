@@ -27,7 +27,6 @@ Public Class Overload_2
     ''' Stops any background narration so speech does not continue after the form has closed.
     ''' </summary>
     Private Sub Overload_2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -45,11 +44,10 @@ Public Class Overload_2
 
                 Case "Introduction"
 
-                    ' The old synthesizer is paused and disposed before a new one is made, so
+                    ' The old synthesizer is disposed before a new one is made, so
                     ' speech from the previous tab stops instead of overlapping. A disposed
                     ' SpeechSynthesizer cannot be reused, so a fresh instance is required every
                     ' time.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -69,7 +67,6 @@ Public Class Overload_2
 
                 Case "Points to Ponder - 1"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -86,7 +83,6 @@ Public Class Overload_2
 
                 Case "Points to Ponder - 2"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -100,7 +96,6 @@ Public Class Overload_2
 
                 Case "A Last Point to Note"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -116,7 +111,6 @@ Public Class Overload_2
 
                 Case "A Pitfall"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -140,7 +134,6 @@ Public Class Overload_2
    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
 
-            synth.Pause()
             synth.Dispose()
 
         Else
@@ -154,7 +147,6 @@ Public Class Overload_2
 
                     ' This synthesizer is already disposed if Mute was checked before, and Dispose
                     ' is called on it again before it is replaced.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -172,7 +164,6 @@ Public Class Overload_2
 
                 Case "Points to Ponder - 1"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -189,7 +180,6 @@ Public Class Overload_2
 
                 Case "Points to Ponder - 2"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -203,7 +193,6 @@ Public Class Overload_2
 
                 Case "A Last Point to Note"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -219,7 +208,6 @@ Public Class Overload_2
 
                 Case "A Pitfall"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)

@@ -16,7 +16,6 @@ Public Class Overload_3
     ''' Stops and releases any narration still playing so speech does not outlive the window.
     ''' </summary>
     Private Sub Overload_3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -48,10 +47,9 @@ Public Class Overload_3
             Dim tab_to_select As String = TabControl1.SelectedTab.Text
 
             If tab_to_select = "Overloading the Addition Operator" Then
-                ' SpeakAsync queues on the same synthesizer, so the old one is paused, disposed
+                ' SpeakAsync queues on the same synthesizer, so the old one is disposed
                 ' and replaced to keep the new slide from playing over or waiting behind the
                 ' previous one.
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 ' A fresh synthesizer starts with the default voice, so the hint is reapplied
@@ -59,19 +57,16 @@ Public Class Overload_3
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("We’ll now overload the addition operator for our C Box class. Here, by adding two boxes we mean creating a box that is big enough to contain the two boxes stacked on top of each other. Hence, the length and width of the new box will be the larger of the two, and the height will be the sum of the heights of the two boxes. Since you need to access the private members of the class for the addition operator, you’ll make this a member function. To avoid unnecessary copying of the right argument when the function is called, we take the parameter as a const reference (it does not modify the object). The function is also declared as const since it does not modify the object for which it is called.")
             ElseIf tab_to_select = "Increment/Decrement Operators" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Overloading the plus plus and minus minus operators is a little different in the sense that there are prefix and postfix versions. In native C++, the overloaded operator is different for both the versions of these operators. Here we've shown a simple Length class – a real one would be more sophisticated, but for an example, this is enough. Here we’ve shown overloaded functions for both the versions of the operators.")
             ElseIf tab_to_select = "Increment/Decrement Operators - Understanding the Code" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("In the prefix version, the operand is incremented or decreased before it’s used in an expression. Hence, we simply return a reference to the object after incrementing or decrementing. For the postfix version, the operand is incremented after it is used in an expression. Hence, we create an object which is a copy of the current object, increment the current object, and then return the copy.")
             ElseIf tab_to_select = "Overloading the Function Call Operator" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -86,32 +81,27 @@ Public Class Overload_3
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             ' A new, idle synthesizer is still created so later calls never hit a disposed object.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
         Else
             ' Reads whichever tab is showing, since unmuting does not change the selection.
             Dim tab_to_select As String = TabControl1.SelectedTab.Text
             If tab_to_select = "Overloading the Addition Operator" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("We’ll now overload the addition operator for our C Box class. Here, by adding two boxes we mean creating a box that is big enough to contain the two boxes stacked on top of each other. Hence, the length and width of the new box will be the larger of the two, and the height will be the sum of the heights of the two boxes. Since you need to access the private members of the class for the addition operator, you’ll make this a member function. To avoid unnecessary copying of the right argument when the function is called, we take the parameter as a const reference (it does not modify the object). The function is also declared as const since it does not modify the object for which it is called.")
             ElseIf tab_to_select = "Increment/Decrement Operators" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Overloading the plus plus and minus minus operators is a little different in the sense that there are prefix and postfix versions. In native C++, the overloaded operator is different for both the versions of these operators. Here we've shown a simple Length class – a real one would be more sophisticated, but for an example, this is enough. Here we’ve shown overloaded functions for both the versions of the operators.")
             ElseIf tab_to_select = "Increment/Decrement Operators - Understanding the Code" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("In the prefix version, the operand is incremented or decreased before it’s used in an expression. Hence, we simply return a reference to the object after incrementing or decrementing. For the postfix version, the operand is incremented after it is used in an expression. Hence, we create an object which is a copy of the current object, increment the current object, and then return the copy.")
             ElseIf tab_to_select = "Overloading the Function Call Operator" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)

@@ -24,7 +24,6 @@ Public Class Pointers_1
                 ' The old synthesizer is stopped and thrown away rather than reused. SpeakAsync on
                 ' the same instance would queue this tab's text behind the previous tab's
                 ' unfinished narration.
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 ' The voice hint belongs to each instance, so it has to be set again on every new
@@ -37,7 +36,6 @@ Public Class Pointers_1
                                    "you can have pointers to int, char, string, etc. We'll first cover the basics of pointers, and then look " &
                                    "at arrays, which will be required to continue.")
             ElseIf context = "Declaring Pointers" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -46,7 +44,6 @@ Public Class Pointers_1
                                  "datatype. You can also mix declarations. It's a common convention in C++ to put the letter p at the beginning " &
                                  "of a pointer variable name to denote that it’s a pointer.")
             ElseIf context = "The Address-Of Operator" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -54,7 +51,6 @@ Public Class Pointers_1
                                  "use the address-of operator as shown. This concept is important. The variable num holds the value 5, and has a memory " &
                                  "address of its own, say 1001. pnum is a pointer, which holds the address value 1001.")
             ElseIf context = "The Indirection Operator" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -63,7 +59,6 @@ Public Class Pointers_1
                                   "of a variable, you use the indirection operator. Shown is how you use it. We'll discuss arithmetic with pointers shortly. Using " &
                                   "the indirection operator to get the value of the variable is also called de-referencing the pointer.")
             ElseIf context = "Initializing Pointers" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -73,7 +68,6 @@ Public Class Pointers_1
                                  "declaration. In that case, you can make the pointer point to nothing. For that you use the keyword null P T R. " &
                                  "Shown is how you make a pointer point to nothing.")
             ElseIf context = "Pointers to Char" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -82,7 +76,6 @@ Public Class Pointers_1
                                  "character literal in the pointer sentence. Shown an example of working with character pointers. " &
                                  "Before continuing with pointers, we’ll cover arrays.")
             ElseIf context = "Memory Usage by Pointers" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -105,7 +98,6 @@ Public Class Pointers_1
             ' Muting disposes the synthesizer outright, and it stays disposed until the box is
             ' cleared. Every use of synth elsewhere is guarded by the Checked state for that
             ' reason.
-            synth.Pause()
             synth.Dispose()
         ElseIf CheckBox1.Checked = False Then
             ' Unmuting restarts the current tab's narration from the beginning. Where the speech
@@ -175,7 +167,6 @@ Public Class Pointers_1
         ' When muted, the synthesizer was already disposed by CheckBox1_CheckedChanged, so it is
         ' only stopped here when not muted.
         If CheckBox1.Checked = False Then
-            synth.Pause()
             synth.Dispose()
         End If
     End Sub

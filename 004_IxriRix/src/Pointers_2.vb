@@ -13,7 +13,6 @@ Public Class Pointers_2
                 Case "Arrays of Pointers"
                     ' Dispose stops the current SpeakAsync; the synthesizer is then replaced
                     ' because a disposed instance cannot speak again.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     ' A new SpeechSynthesizer starts with the default voice, so the female hint
@@ -25,7 +24,6 @@ Public Class Pointers_2
                     synth.SpeakAsync("You can have arrays of pointers which point to the same datatype. This is most useful when working with arrays of character pointers, which lets you have a 1D array of strings. We'll be more interested in working with arrays of pointers to char than other datatypes. We'll do a simple example by taking input of a number from 1 to 5, and then converting that to its ordinal form (1 becomes first, 2 becomes second, and so on). But there's a small problem with this code – although the compiler allocates space for the pointer array based on the number of strings, the code using the array assumes that there are 5 pointers in the array. So if you were to increase the number of strings in the pointer array, you would have to change the code everywhere. This is where the sizeof operator comes in.")
                    
                 Case "The size_t Datatype"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -35,7 +33,6 @@ Public Class Pointers_2
                     synth.SpeakAsync("The size underscore t is a type defined by the standard library using typedef to be equivalent to one of the fundamental datatypes, usually unsigned int. Many functions in the standard library return a value of type size underscore t. Based on the computer hardware, the size_t datatype can be defined to be the equivalent of the most suitable fundamental datatype in the current machine environment. The sizeof operator also produces a value of type size underscore t.")
                     
                 Case "The sizeof Operator"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -43,7 +40,6 @@ Public Class Pointers_2
                     synth.SpeakAsync("The sizeof operator produces a value of type size underscore t, which gives the number of bytes occupied by the operand. The syntax is shown. In an array, the sizeof operator can be used with a single element or with the whole array. This operator is useful in finding the number of elements in a pointer array. Since each pointer occupies 4 bytes, it can be used as shown.")
                     
                 Case "The sizeof Operator Continued"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -62,9 +58,8 @@ Public Class Pointers_2
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
-            ' Leaves a live, idle instance in synth so later Pause and Dispose calls, including on
+            ' Leaves a live, idle instance in synth so later Dispose calls, including on
             ' close, have an undisposed object to act on.
             synth = New System.Speech.Synthesis.SpeechSynthesizer
         ElseIf CheckBox1.Checked = False Then
@@ -106,7 +101,6 @@ Public Class Pointers_2
 
     Private Sub Pointers_2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Stops any narration still playing so it does not outlast the window.
-        synth.Pause()
         synth.Dispose()
     End Sub
 

@@ -18,7 +18,6 @@ Public Class Pointers_3
                 ' Speech from the previous tab may still be playing asynchronously. Disposing the
                 ' synthesizer ends it, and a disposed instance cannot speak again, so a new one
                 ' replaces it.
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer()
                 ' The voice hint belongs to the instance, so it is set again on every new
@@ -26,13 +25,11 @@ Public Class Pointers_3
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("In our previous example of ordinal numbers, it would be preferable if we protected the array of pointers from being modified. Let’s look at our array of pointers again. As we saw, when we initialize each pointer to something, it is stored as an array of const char, which means the value cannot be changed. Star words of 0 is already First, and is an array of const char. It makes sense to avoid these crashes, and you can do that by making the pointers constant.")
             ElseIf selected = "Pointers to Constants Contd." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
                 synth.SpeakAsync("To make an array of pointers to constants, you simply use the const keyword as shown. If you now attempt to change these strings, the compiler will flag it as an error. However, you could still write the code shown. Now both these pointers point to the same string. Note that here we are not changing the values being pointed to – we are simply changing what the pointers point to. It only makes sense now that we also forbid this kind of change as well – and that can be done with constant pointers.")
             ElseIf selected = "Constant Pointers" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New Speech.Synthesis.SpeechSynthesizer()
                 synth.SelectVoiceByHints(Speech.Synthesis.VoiceGender.Female)
@@ -43,9 +40,8 @@ Public Class Pointers_3
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         ' Muting swaps in a fresh idle synthesizer rather than leaving the field disposed, because
-        ' FormClosed and later tab changes still call Pause and Dispose on it.
+        ' FormClosed and later tab changes still call Dispose on it.
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             synth = New Speech.Synthesis.SpeechSynthesizer()
         ElseIf CheckBox1.Checked = False Then
@@ -77,7 +73,6 @@ Public Class Pointers_3
     ''' Disposing here ends any asynchronous narration still playing when the screen closes.
     ''' </summary>
     Private Sub Pointers_3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 End Class

@@ -20,7 +20,6 @@ Public Class Pointers_5
                 Case "Introduction"
                     ' A disposed synthesizer cannot be reused, so a new one has to be created
                     ' before speaking again.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     ' A new instance starts with the default voice, so the female hint is applied
@@ -31,25 +30,21 @@ Public Class Pointers_5
                     ' and both copies must be kept in step.
                     synth.SpeakAsync("Working with arrays with a fixed number of elements can be restrictive. Sometimes you’ll want to make arrays whose number of elements is given by the value of a variable. Memory allocation for this can obviously not be done during compilation, and hence it has to be done during program execution, that is, dynamically. Given the power of pointers, this is pretty easy in C++. When your code is being executed, there will be unused memory in the computer. This memory is called the heap memory. You can use this heap memory to allocate memory dynamically.")
                 Case "The new and delete Keywords"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Dynamically allocating memory is pretty straightforward. You create a pointer of the required datatype and then use the ‘new’ keyword to allocate memory. Here you should remember that all pointers should be initialized. Dynamic allocation involves a lot of pointers, so you should make sure that they don’t have any valid addresses. Hence it’s necessary to initialize it to null P T R. In the second line of code, we take 4 bytes of memory from the heap and allocate the memory to pnum. Now pnum points to an int variable, and the variable can be used by using the indirection operator.")
                 Case "New and Delete Keywords"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Sometimes the new operator may not be able to allocate the required amount of memory. In that case, you’ll get a runtime exception. You’ll learn how to deal with exceptions later. When you’re done using the pointer, you should use the delete operator to release the memory used by the variable, as shown. This is important as otherwise, the memory will not be available for other variables. When this happens, it’s called a memory leak.")
                 Case "Dynamic Allocation for Arrays"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Dynamically allocating memory for arrays is not too different from that of normal variables. Assuming P num is a pointer to an int, here’s how you’d dynamically allocate it to an array. You've already learnt how to refer to an element in an array using pointer notation. Deleting dynamically allocated arrays is also only slightly different. Note the square brackets before the pointer name. You can write the same statement for any dimensioned array. After you release the memory used by a pointer, it’s important to reset the pointer by assigning it to null P T R.")
                 Case "Dynamic Allocation for Multi-Dimensional Arrays"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -75,7 +70,6 @@ Public Class Pointers_5
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             ' The fresh instance here gets no voice hint. That is fine because every later
             ' SpeakAsync call replaces it and sets the voice first.
@@ -85,31 +79,26 @@ Public Class Pointers_5
             ' "Example", stays silent after unmuting.
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Working with arrays with a fixed number of elements can be restrictive. Sometimes you’ll want to make arrays whose number of elements is given by the value of a variable. Memory allocation for this can obviously not be done during compilation, and hence it has to be done during program execution, that is, dynamically. Given the power of pointers, this is pretty easy in C++. When your code is being executed, there will be unused memory in the computer. This memory is called the heap memory. You can use this heap memory to allocate memory dynamically.")
                 Case "The new and delete Keywords"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Dynamically allocating memory is pretty straightforward. You create a pointer of the required datatype and then use the ‘new’ keyword to allocate memory. Here you should remember that all pointers should be initialized. Dynamic allocation involves a lot of pointers, so you should make sure that they don’t have any valid addresses. Hence it’s necessary to initialize it to null P T R. In the second line of code, we take 4 bytes of memory from the heap and allocate the memory to pnum. Now pnum points to an int variable, and the variable can be used by using the indirection operator.")
                 Case "New and Delete Keywords"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Sometimes the new operator may not be able to allocate the required amount of memory. In that case, you’ll get a runtime exception. You’ll learn how to deal with exceptions later. When you’re done using the pointer, you should use the delete operator to release the memory used by the variable, as shown. This is important as otherwise, the memory will not be available for other variables. When this happens, it’s called a memory leak.")
                 Case "Dynamic Allocation for Arrays"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
                     synth.SpeakAsync("Dynamically allocating memory for arrays is not too different from that of normal variables. Assuming P num is a pointer to an int, here’s how you’d dynamically allocate it to an array. You've already learnt how to refer to an element in an array using pointer notation. Deleting dynamically allocated arrays is also only slightly different. Note the square brackets before the pointer name. You can write the same statement for any dimensioned array. After you release the memory used by a pointer, it’s important to reset the pointer by assigning it to null P T R.")
                 Case "Dynamic Allocation for Multi-Dimensional Arrays"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
                     synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
@@ -132,7 +121,6 @@ Public Class Pointers_5
     ''' Disposing here ends any narration still playing when the window closes.
     ''' </summary>
     Private Sub Pointers_5_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 End Class

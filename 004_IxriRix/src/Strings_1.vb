@@ -13,7 +13,6 @@ Public Class Strings_1
     Dim synth As New SpeechSynthesizer
 
     Private Sub Strings_1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -30,7 +29,6 @@ Public Class Strings_1
                     ' Stops and disposes the current voice before the new one starts, so two
                     ' slides are never read over each other. A disposed synthesizer cannot be
                     ' reused, so a new one is created.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     ' Each new instance starts with the default voice, so the female hint is
@@ -44,7 +42,6 @@ Public Class Strings_1
 
                 Case "Input and Length"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -56,7 +53,6 @@ Public Class Strings_1
 
                 Case "Concatenating Strings"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -76,14 +72,12 @@ Public Class Strings_1
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             ' Nothing is created here. The next narration builds a fresh synthesizer.
-            synth.Pause()
             synth.Dispose()
         Else
             ' Same captions and texts as the Selected handler, so keep both in step.
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -95,7 +89,6 @@ Public Class Strings_1
 
                 Case "Input and Length"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -107,7 +100,6 @@ Public Class Strings_1
 
                 Case "Concatenating Strings"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)

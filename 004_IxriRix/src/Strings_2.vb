@@ -3,12 +3,11 @@ Imports System.Speech.Synthesis
 Public Class Strings_2
     ''' <summary>
     ''' One synthesizer serves the whole form. It is replaced whenever narration restarts, so this
-    ''' field must always hold a live instance for the Pause and Dispose calls below.
+    ''' field must always hold a live instance for the Dispose calls below.
     ''' </summary>
     Dim synth As New SpeechSynthesizer
     Private Sub Strings_2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' Pause stops the speaking voice before the instance is released when the form closes.
-        synth.Pause()
+        ' Dispose stops the speaking voice as the instance is released when the form closes.
         synth.Dispose()
     End Sub
     Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
@@ -22,7 +21,6 @@ Public Class Strings_2
                     ' SpeakAsync queues behind any speech still running on the same instance.
                     ' Replacing the synthesizer makes the new tab's narration start at once
                     ' instead of after the previous one.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -33,7 +31,6 @@ Public Class Strings_2
 
                 Case "The append Function"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -41,7 +38,6 @@ Public Class Strings_2
 
                 Case "Modifying Strings"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -57,9 +53,8 @@ Public Class Strings_2
         ' Checked means muted.
         If CheckBox1.Checked = True Then
 
-            synth.Pause()
             synth.Dispose()
-            ' A fresh, silent instance keeps later Pause and Dispose calls on a live object, which
+            ' A fresh, silent instance keeps later Dispose calls on a live object, which
             ' a disposed one would not allow.
             synth = New SpeechSynthesizer()
 
@@ -70,7 +65,6 @@ Public Class Strings_2
             Select Case TabControl1.SelectedTab.Text
                 Case "The at and substr Functions"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -79,7 +73,6 @@ Public Class Strings_2
 
                 Case "The append Function"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -87,7 +80,6 @@ Public Class Strings_2
 
                 Case "Modifying Strings"
 
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer()
                     synth.SelectVoiceByHints(VoiceGender.Female)

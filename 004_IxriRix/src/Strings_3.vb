@@ -8,7 +8,7 @@ Imports System.Speech.Synthesis
 Public Class Strings_3
     ''' <summary>
     ''' Replaced, never reused, whenever narration stops or restarts, so it always holds a live
-    ''' instance for the Pause and Dispose calls below.
+    ''' instance for the Dispose calls below.
     ''' </summary>
     Dim synth As New SpeechSynthesizer
 
@@ -22,8 +22,7 @@ Public Class Strings_3
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             ' A fresh idle synthesizer replaces the stopped one, because Narrate and FormClosed
-            ' still call Pause and Dispose on this field.
-            synth.Pause()
+            ' still call Dispose on this field.
             synth.Dispose()
             synth = New SpeechSynthesizer()
         Else
@@ -48,7 +47,6 @@ Public Class Strings_3
         If text IsNot Nothing Then
             ' SpeakAsync would queue behind the previous tab's speech, so a new synthesizer
             ' replaces the old one; the voice hint belongs to the instance and is set again.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -58,7 +56,6 @@ Public Class Strings_3
 
     Private Sub Strings_3_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Stops any narration still playing when the window closes.
-        synth.Pause()
         synth.Dispose()
     End Sub
 End Class

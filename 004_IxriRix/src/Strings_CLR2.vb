@@ -24,7 +24,6 @@ Public Class Strings_CLR2
                     ' Stops any narration still playing asynchronously, so two slides never talk
                     ' over each other. The old instance is then disposed and cannot be reused,
                     ' hence the new one.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     ' The voice hint belongs to the instance, so it must be set again on every new
@@ -32,25 +31,21 @@ Public Class Strings_CLR2
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The String class also defines To Upper and To Lower functions which convert each character in the string to uppercase or lowercase. The Insert function inserts a string at a given position in another string. You can also replace characters using the Replace function")
                 Case "Comparing Strings"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("You can use the String Compare function to compare two strings. If they are equal, it returns 0. If the first string comes before the second when arranged alphabetically, it returns a negative integer. In the reverse case, it returns a positive integer. Here’s an example. There's another version of the Compare function. The third argument is a Boolean. If it is true, the strings are compared ignoring case, otherwise, it is identical to the one shown above.")
                 Case "Searching Strings"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The simplest of searching functions are the Starts With and Ends With. Here’s an example. You can also use Ends With function similarly. Shown is an example which also uses the ternary operator.")
                 Case "Searching Strings - 2"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The Index  Of function returns the index of where the element is first found. If it is not found, it returns -1. You can use S 1 Index Of wide character underscore t where wide character underscore t is the type of the parameter. You can also pass a String hat. You can specify a second integer argument while calling the IndexOf function, which specifies where the search should start from. In this example, we count the number of occurrences of a string in another. There's also a Last Index Of function which searches from the end of a string.")
                 Case "The IndexOfAny Function"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -65,7 +60,6 @@ Public Class Strings_CLR2
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             ' This instance gets no voice hint. Every later narration path replaces it before
             ' speaking.
@@ -75,31 +69,26 @@ Public Class Strings_CLR2
             ' muting and unmuting will speak different words from switching tabs.
             Select Case TabControl1.SelectedTab.Text
                 Case "Some More String Functions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The String class also defines To Upper and To Lower functions which convert each character in the string to uppercase or lowercase. The Insert function inserts a string at a given position in another string. You can also replace characters using the Replace function")
                 Case "Comparing Strings"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("You can use the String Compare function to compare two strings. If they are equal, it returns 0. If the first string comes before the second when arranged alphabetically, it returns a negative integer. In the reverse case, it returns a positive integer. Here’s an example. There's another version of the Compare function. The third argument is a Boolean. If it is true, the strings are compared ignoring case, otherwise, it is identical to the one shown above.")
                 Case "Searching Strings"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The simplest of searching functions are the Starts With and Ends With. Here’s an example. You can also use Ends With function similarly. Shown is an example which also uses the ternary operator.")
                 Case "Searching Strings - 2"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The Index  Of function returns the index of where the element is first found. If it is not found, it returns -1. You can use S 1 Index Of wide character underscore t where wide character underscore t is the type of the parameter. You can also pass a String hat. You can specify a second integer argument while calling the IndexOf function, which specifies where the search should start from. In this example, we count the number of occurrences of a string in another. There's also a Last Index Of function which searches from the end of a string.")
                 Case "The IndexOfAny Function"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -112,7 +101,6 @@ Public Class Strings_CLR2
     ''' Stops and releases the speech so it does not keep playing after the window has gone.
     ''' </summary>
     Private Sub Strings_CLR2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 

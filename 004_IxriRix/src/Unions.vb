@@ -8,11 +8,10 @@ Public Class Unions
     Private synth As New SpeechSynthesizer
 
     ''' <summary>
-    ''' Pausing before disposal halts a narration that SpeakAsync may still be playing, so speech
+    ''' Disposal halts a narration that SpeakAsync may still be playing, so speech
     ''' does not outlive the window.
     ''' </summary>
     Private Sub Unions_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -25,10 +24,9 @@ Public Class Unions
         If CheckBox1.Checked = False Then
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
-                    ' Pausing and discarding the old synthesizer cuts off the previous slide's
+                    ' Discarding the old synthesizer cuts off the previous slide's
                     ' narration; reusing it would queue the new SpeakAsync behind whatever is
                     ' still playing.
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     ' A fresh instance starts with the default voice, so the hint has to be set
@@ -38,7 +36,6 @@ Public Class Unions
                     ' together.
                     synth.SpeakAsync("C++ allows you to have more than one variable that share the same memory. This is done to save memory, and such an arrangement is called a union. There are 4 ways in which you can use one. One situation is where one variable uses the block of memory, but later another variable uses it because the first one is no longer required. It’s recommended that you use dynamic allocation instead of doing this. You could have a situation where an array is required, but you don’t know the datatype since it will depend on the input. Again, it’s recommended that you use pointers and dynamic allocation instead of doing this. Sometimes you might want to interpret a datatype in different ways. For example, Windows sometimes packages 2 short variables to a long variable when passed to a function. You can use a union as means of passing an object or a data value where you don’t know in advance what type it’s going to be. The union can provide for storing any one of the possible range of types that you might have.")
                 Case "Defining a Union"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -46,13 +43,11 @@ Public Class Unions
                                                       "            where union1 is the name of the instance. You can also combine " + _
                                                       "             the declaration of the union and creating of instances the same way you do with a class or a structure. Here, share is called the tag name. To set the value of a member, you can use union1.a = 10; If you use a similar statement later to set the value of b, it will overwrite the value of a. Note that when you initialize a union using curly braces you can only initialize the first member.")
                 Case "Memory Usage by a Union"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The memory occupied by a union instance is the same as the memory occupied by its largest member. In our example, union 1 occupies 4 bytes. In the diagram, we show how the memory is allocated in a union.")
                 Case "Anonymous Unions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -68,7 +63,6 @@ Public Class Unions
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             ' No voice hint is set here, which is harmless because every narration path replaces
             ' this instance before speaking.
@@ -78,13 +72,11 @@ Public Class Unions
             ' in step.
             Select Case TabControl1.SelectedTab.Text
                 Case "Introduction"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("C++ allows you to have more than one variable that share the same memory. This is done to save memory, and such an arrangement is called a union. There are 4 ways in which you can use one. One situation is where one variable uses the block of memory, but later another variable uses it because the first one is no longer required. It’s recommended that you use dynamic allocation instead of doing this. You could have a situation where an array is required, but you don’t know the datatype since it will depend on the input. Again, it’s recommended that you use pointers and dynamic allocation instead of doing this. Sometimes you might want to interpret a datatype in different ways. For example, Windows sometimes packages 2 short variables to a long variable when passed to a function. You can use a union as means of passing an object or a data value where you don’t know in advance what type it’s going to be. The union can provide for storing any one of the possible range of types that you might have.")
                 Case "Defining a Union"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
@@ -92,13 +84,11 @@ Public Class Unions
                                                       "            where union1 is the name of the instance. You can also combine " + _
                                                       "             the declaration of the union and creating of instances the same way you do with a class or a structure. Here, share is called the tag name. To set the value of a member, you can use union1.a = 10; If you use a similar statement later to set the value of b, it will overwrite the value of a. Note that when you initialize a union using curly braces you can only initialize the first member.")
                 Case "Memory Usage by a Union"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)
                     synth.SpeakAsync("The memory occupied by a union instance is the same as the memory occupied by its largest member. In our example, union 1 occupies 4 bytes. In the diagram, we show how the memory is allocated in a union.")
                 Case "Anonymous Unions"
-                    synth.Pause()
                     synth.Dispose()
                     synth = New SpeechSynthesizer
                     synth.SelectVoiceByHints(VoiceGender.Female)

@@ -12,7 +12,6 @@ Public Class Using_Classes
     ''' Disposing here stops any narration still running after the form closes.
     ''' </summary>
     Private Sub Using_Classes_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        synth.Pause()
         synth.Dispose()
     End Sub
 
@@ -25,15 +24,13 @@ Public Class Using_Classes
             ' boxes" in the designer silently stops that tab's narration.
             Dim pageName As String = TabControl1.SelectedTab.Text
             If pageName = "Introduction" Then
-                ' Pausing and disposing ends the current narration before the new one starts.
+                ' Disposing ends the current narration before the new one starts.
                 ' Disposed synthesizers are not reused, so a fresh one is created each time.
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("One main objective of object orientation is to model the real world. You want to provide a toolkit of functions for your C Box class so that anyone can use it. This toolkit is a class interface. We'll list out what we might need to provide in our interface. We’ve already provided for a greater than operator. We’ll need to include more comparison operators. We already have a + operator that adds two boxes. We can also make a function that multiplies a C Box by an integer to return a new C Box that can hold that many C Boxes. Since you already have the overloads for the + and comparing, we’ll do the multiplying by an integer part.")
             ElseIf pageName = "Dividing boxes" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -45,21 +42,18 @@ Public Class Using_Classes
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked Then
             ' Muting discards the speaking synthesizer but leaves a fresh one in the field, so
-            ' later Pause and Dispose calls never hit a disposed object.
-            synth.Pause()
+            ' later Dispose calls never hit a disposed object.
             synth.Dispose()
             synth = New SpeechSynthesizer()
         Else
             ' Unmuting restarts the current tab's narration from the beginning.
             Dim pageName As String = TabControl1.SelectedTab.Text
             If pageName = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("One main objective of object orientation is to model the real world. You want to provide a toolkit of functions for your C Box class so that anyone can use it. This toolkit is a class interface. We'll list out what we might need to provide in our interface. We’ve already provided for a greater than operator. We’ll need to include more comparison operators. We already have a + operator that adds two boxes. We can also make a function that multiplies a C Box by an integer to return a new C Box that can hold that many C Boxes. Since you already have the overloads for the + and comparing, we’ll do the multiplying by an integer part.")
             ElseIf pageName = "Dividing boxes" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)

@@ -30,28 +30,24 @@ Public Class Form1
         If TabControl1.SelectedTab.Text = "Input from Keyboard" Then
             ' Stop the previous tab's speech before the next starts. A disposed synthesizer can't
             ' be reused, so a new one is made and its voice hint is set again.
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("Input from the Keyboard. Input from keyboard is obtained through the standard input stream, cin, using the extraction operator for a stream. Input statements are executed from the left to right, so the first value is stored in num1, then num2. Values of other data types like float and char are also read in the same way. The stream input and operations automatically deals with variables and data of any of the fundamental data types.")
 
         ElseIf TabControl1.SelectedTab.Text = "Formatting Output" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("Formatting Output. Formatting output is important in the development of output screens, which can be easily read and understood. This can be achieved using the #include directive called iomanip. setw(manipulator). The setw( ) manipulator sets the width of the field assigned for the output. It takes the size of the field (no. of characters) as a parameter. setprecision(manipulator). It sets the total no. of digits to be displayed, when printing floating point numbers. To set no. of decimal places, use an ios flag.")
 
         ElseIf TabControl1.SelectedTab.Text = "Additional IOS flags" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)
             synth.SpeakAsync("Given below is a table of IOS flags.")
 
         ElseIf TabControl1.SelectedTab.Text = "Escape Sequences" Then
-            synth.Pause()
             synth.Dispose()
             synth = New System.Speech.Synthesis.SpeechSynthesizer
             synth.SelectVoiceByHints(System.Speech.Synthesis.VoiceGender.Female)

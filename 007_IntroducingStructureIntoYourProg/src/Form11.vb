@@ -35,7 +35,6 @@ Public Class Form11
         ' queued is left to resume later. The replacement gets no voice hint here; every speaking
         ' branch sets it before use.
         If CheckBox1.Checked = True Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer
         Else
@@ -43,48 +42,41 @@ Public Class Form11
             ' where muting stopped it. Nothing is spoken on the Welcome! tab, since its greeting
             ' is only given at load.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Returning Values from a Function. All the example functions that you have created have returned a single value. Is it possible to return anything other than a single value? Well, not directly, but as I said earlier, the single value returned need not be a numeric value; it could also be an address, which provides the key to returning any amount of data. So, the solution lies in making use of pointers. You must be very careful with these mechanisms. Now, we’ll see some pitfalls that we might come across, and see how to avoid them.")
 
             ElseIf TabControl1.SelectedTab.Text = "Pointer" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Returning a pointer value is easy. A pointer value is just an address, so if you want to return the address of some variable value, you can just write the following. So let’s look at a function, that returns a pointer. Let’s assume that you need a function that returns a pointer to a memory location containing three times its argument value. Let me warn you in advance that this function doesn’t work. Our first attempt to implement such a function might look like this. Let's have a closer look at what happens actually.")
             ElseIf TabControl1.SelectedTab.Text = "Pitfall 1" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("A Cast Iron Rule for Returning Addresses. Never, ever, return the address of a local automatic variable from a function. Now, we'll see how we can rectify our mistake. The answer lies in dynamic memory allocation. With the operator new, you can create a new variable in the free store that continues to exist until it is eventually destroyed by delete — or until the program ends. You need to remember that with dynamic memory allocation from within a native C++ function such as this, more memory is allocated each time the function is called. The onus is on the calling program to delete the memory when it’s no longer required. It’s easy to forget to do this in practice, and at some point, the program fails. As mentioned before, this sort of problem is referred to as a memory leak. Have a look at the corrected program, with the explanation.")
 
             ElseIf TabControl1.SelectedTab.Text = "Reference" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Returning a Reference. You can also return an lvalue reference from a function. You have to be careful with this too. Because an lvalue reference has no existence in its own right , you must be sure that the object that it refers to still exists after the function completes execution. It's very easy to forget this when you use references in a function because they appear to be just like ordinary variables. References as return types are of primary significance in the context of object-oriented programming. Let’s have a look at an example that illustrates the use of reference return types.")
 
             ElseIf TabControl1.SelectedTab.Text = "Pitfall 2" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("A similar rule to the one concerning the return of a pointer from a function also applies to returning references: Never, ever, return a reference to a local variable from a function. We'll leave the topic of returning a reference from a function for now, but there are much more interesting things to lookout for in this topic. We will come back to it again in the context of user-defined types and object-oriented programming.")
 
             ElseIf TabControl1.SelectedTab.Text = "Static Variables" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Static Variables in a Function. There are some things you can’t do with automatic variables within a function. You can’t count how many times a function is called, for example, because you can’t accumulate a value from one call to the next. There’s more than one way to do this if you need to. Reference Parameter - to update a count in the calling program, but this wouldn’t help if the function was called from lots of different places within a program. Global Variable - incremented from within the function, but it is risky to use, since can be accessed from anywhere in a program, it is very easy to change them accidentally. The basic problem in applications having multiple threads of execution that access a global variable, is that one thread can change the value of it while another is working with it. So, it is best to avoid global variables in such circumstances. Static Variable – it’s value persists from one call of a function to the next. E.g. to declare a variable count as static, and initialize it to 0, the same form of declaration as seen in earlier chapters, is used.")
 
             ElseIf TabControl1.SelectedTab.Text = "Recursive Function Calls" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -105,7 +97,6 @@ Public Class Form11
                 ' Disposing the old synthesizer ends whatever it was still saying, so a tab switch
                 ' cuts the last narration off mid-sentence. A disposed synthesizer cannot be
                 ' reused, hence the new instance.
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 ' A fresh synthesizer starts with the default voice, so the female hint has to be
@@ -117,41 +108,35 @@ Public Class Form11
                 synth.SpeakAsync("Returning Values from a Function. All the example functions that you have created have returned a single value. Is it possible to return anything other than a single value? Well, not directly, but as I said earlier, the single value returned need not be a numeric value; it could also be an address, which provides the key to returning any amount of data. So, the solution lies in making use of pointers. You must be very careful with these mechanisms. Now, we’ll see some pitfalls that we might come across, and see how to avoid them.")
 
             ElseIf TabControl1.SelectedTab.Text = "Pointer" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Returning a pointer value is easy. A pointer value is just an address, so if you want to return the address of some variable value, you can just write the following. So let’s look at a function, that returns a pointer. Let’s assume that you need a function that returns a pointer to a memory location containing three times its argument value. Let me warn you in advance that this function doesn’t work. Our first attempt to implement such a function might look like this. Let's have a closer look at what happens actually.")
             ElseIf TabControl1.SelectedTab.Text = "Pitfall 1" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("A Cast Iron Rule for Returning Addresses. Never, ever, return the address of a local automatic variable from a function. Now, we'll see how we can rectify our mistake. The answer lies in dynamic memory allocation. With the operator new, you can create a new variable in the free store that continues to exist until it is eventually destroyed by delete — or until the program ends. You need to remember that with dynamic memory allocation from within a native C++ function such as this, more memory is allocated each time the function is called. The onus is on the calling program to delete the memory when it’s no longer required. It’s easy to forget to do this in practice, and at some point, the program fails. As mentioned before, this sort of problem is referred to as a memory leak. Have a look at the corrected program, with the explanation.")
 
             ElseIf TabControl1.SelectedTab.Text = "Reference" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Returning a Reference. You can also return an lvalue reference from a function. You have to be careful with this too. Because an lvalue reference has no existence in its own right , you must be sure that the object that it refers to still exists after the function completes execution. It's very easy to forget this when you use references in a function because they appear to be just like ordinary variables. References as return types are of primary significance in the context of object-oriented programming. Let’s have a look at an example that illustrates the use of reference return types.")
 
             ElseIf TabControl1.SelectedTab.Text = "Pitfall 2" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("A similar rule to the one concerning the return of a pointer from a function also applies to returning references: Never, ever, return a reference to a local variable from a function. We'll leave the topic of returning a reference from a function for now, but there are much more interesting things to lookout for in this topic. We will come back to it again in the context of user-defined types and object-oriented programming.")
 
             ElseIf TabControl1.SelectedTab.Text = "Static Variables" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Static Variables in a Function. There are some things you can’t do with automatic variables within a function. You can’t count how many times a function is called, for example, because you can’t accumulate a value from one call to the next. There’s more than one way to do this if you need to. Reference Parameter - to update a count in the calling program, but this wouldn’t help if the function was called from lots of different places within a program. Global Variable - incremented from within the function, but it is risky to use, since can be accessed from anywhere in a program, it is very easy to change them accidentally. The basic problem in applications having multiple threads of execution that access a global variable, is that one thread can change the value of it while another is working with it. So, it is best to avoid global variables in such circumstances. Static Variable – it’s value persists from one call of a function to the next. E.g. to declare a variable count as static, and initialize it to 0, the same form of declaration as seen in earlier chapters, is used.")
 
             ElseIf TabControl1.SelectedTab.Text = "Recursive Function Calls" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)

@@ -35,25 +35,21 @@ Public Class Form12
         If CheckBox1.Checked = True Then
             ' Muting only discards the synthesizer. Every speaking path below selects the voice
             ' again, so the new instance needs no voice here.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
         ElseIf TabControl1.SelectedTab.Text = "Introduction" Then
             ' Stop the current reading and swap in a new synthesizer. A disposed instance cannot
             ' be reused, and a fresh one drops any speech still queued from the previous slide.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("Introduction to Function Overloading. Function overloading allows you to use the same function name for defining several functions as long as they each have different parameter lists. When the function is called, the compiler chooses the correct version for the job based on the list of arguments you supply. Obviously, the compiler must always be able to decide unequivocally which function should be selected in any particular instance of a function call, so the parameter list for each function in a set of overloaded functions must be unique. Example, for a function max(), you could create overloaded functions with the following prototypes:")
         ElseIf TabControl1.SelectedTab.Text = "Function Overloading" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
             synth.SpeakAsync("These functions share a common name, but have a different parameter list. In general, overloaded functions can be differentiated by having corresponding parameters of different types, or by having a different number of parameters. Note that a different return type does not distinguish a function adequately. You can’t add the following function to the previous set. In fact, every function — not just overloaded functions — is said to have a signature, where the signature of a function is determined by: The name of the function. The parameter list of the function. All functions in a program must have unique signatures; otherwise, the program does not compile.")
         ElseIf TabControl1.SelectedTab.Text = "Reference Types and Overload Selection" Then
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
             synth.SelectVoiceByHints(VoiceGender.Female)
@@ -70,19 +66,16 @@ Public Class Form12
             ' These branches must match the ones in CheckBox1_CheckedChanged, so switching tabs
             ' and unmuting read the same text for the same slide.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Introduction to Function Overloading. Function overloading allows you to use the same function name for defining several functions as long as they each have different parameter lists. When the function is called, the compiler chooses the correct version for the job based on the list of arguments you supply. Obviously, the compiler must always be able to decide unequivocally which function should be selected in any particular instance of a function call, so the parameter list for each function in a set of overloaded functions must be unique. Example, for a function max(), you could create overloaded functions with the following prototypes:")
             ElseIf TabControl1.SelectedTab.Text = "Function Overloading" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("These functions share a common name, but have a different parameter list. In general, overloaded functions can be differentiated by having corresponding parameters of different types, or by having a different number of parameters. Note that a different return type does not distinguish a function adequately. You can’t add the following function to the previous set. In fact, every function — not just overloaded functions — is said to have a signature, where the signature of a function is determined by: The name of the function. The parameter list of the function. All functions in a program must have unique signatures; otherwise, the program does not compile.")
             ElseIf TabControl1.SelectedTab.Text = "Reference Types and Overload Selection" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)

@@ -97,7 +97,6 @@ Public Class Form8
         If CheckBox1.Checked Then
             ' The replacement synthesizer made on mute gets no voice hint. Every speaking branch
             ' sets the voice itself before it talks, so the hint is not needed here.
-            synth.Pause()
             synth.Dispose()
             synth = New SpeechSynthesizer()
         Else
@@ -105,7 +104,6 @@ Public Class Form8
             ' handler has to be copied to the other, or unmuting and tab switching will read
             ' different words.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 ' The voice hint is reapplied because the line above created a new synthesizer
@@ -113,11 +111,10 @@ Public Class Form8
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 Dim Speech1 As String = "Passing Arguments to a Function. The arguments you specify when a function is called should usually correspond in type and sequence to the parameters appearing in the definition of the function. As you saw in the previous example, if the type of an argument you specify in a function call doesn’t correspond with the type of the parameter in the function definition, the compiler arranges for the argument to be converted to the required type. If the conversion is not to be possible, you get an error message from the compiler. However, even if the conversion is possible and the code compiles, it could well result in the loss of data (for example, from type long to type short) and should therefore be avoided. There are two mechanisms used generally in C++ to pass arguments to functions. The first mechanism applies when you specify the parameters in the function definition as ordinary variables (not references). This is called the pass-by-value method of transferring data to a function."
                 ' SpeakAsync returns at once, so the UI stays responsive while the text is read.
-                ' The next Pause and Dispose is what interrupts it.
+                ' The next Dispose is what interrupts it.
                 synth.SpeakAsync(Speech1)
 
             ElseIf TabControl1.SelectedTab.Text = "Pass-by-Value" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -125,7 +122,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech2)
 
             ElseIf TabControl1.SelectedTab.Text = "Passing Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -133,7 +129,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech3)
 
             ElseIf TabControl1.SelectedTab.Text = "Pointers as Args." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -141,7 +136,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech4)
 
             ElseIf TabControl1.SelectedTab.Text = "Multidimensional Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -149,7 +143,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech5)
 
             ElseIf TabControl1.SelectedTab.Text = "References as Args." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -157,7 +150,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech6)
 
             ElseIf TabControl1.SelectedTab.Text = "Const. and Rvalue Ref." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -165,7 +157,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech7)
 
             ElseIf TabControl1.SelectedTab.Text = "Arguments to main()" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -173,7 +164,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech8)
 
             ElseIf TabControl1.SelectedTab.Text = "Variable No. of Args." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -196,10 +186,9 @@ Public Class Form8
             ' drops its narration. "Welcome!" has no branch, so selecting it leaves any speech
             ' already playing untouched.
             If TabControl1.SelectedTab.Text = "Introduction" Then
-                ' Pause, Dispose and a fresh SpeechSynthesizer, in that order, cut off whatever is
+                ' Dispose and a fresh SpeechSynthesizer, in that order, cut off whatever is
                 ' still being read before the new text starts. A disposed synthesizer cannot be
                 ' reused, so the field must be reassigned before anything else touches it.
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 ' A new SpeechSynthesizer starts with the default voice, so the female hint has to
@@ -211,7 +200,6 @@ Public Class Form8
 
 
             ElseIf TabControl1.SelectedTab.Text = "Pass-by-Value" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -219,7 +207,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech2)
 
             ElseIf TabControl1.SelectedTab.Text = "Passing Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -227,7 +214,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech3)
 
             ElseIf TabControl1.SelectedTab.Text = "Pointers as Args." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -235,7 +221,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech4)
 
             ElseIf TabControl1.SelectedTab.Text = "Multidimensional Arrays" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -243,7 +228,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech5)
 
             ElseIf TabControl1.SelectedTab.Text = "References as Args." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -251,7 +235,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech6)
 
             ElseIf TabControl1.SelectedTab.Text = "Const. and Rvalue Ref." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -259,7 +242,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech7)
 
             ElseIf TabControl1.SelectedTab.Text = "Arguments to main()" Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -267,7 +249,6 @@ Public Class Form8
                 synth.SpeakAsync(Speech8)
 
             ElseIf TabControl1.SelectedTab.Text = "Variable No. of Args." Then
-                synth.Pause()
                 synth.Dispose()
                 synth = New SpeechSynthesizer()
                 synth.SelectVoiceByHints(VoiceGender.Female)
