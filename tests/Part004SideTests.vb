@@ -134,6 +134,12 @@ Public Class Part004SideTests
     End Sub
 
     <Fact>
+    Public Sub BitwiseAndResultIsReadAsFour()
+        Dim said = Spoken(Sub() OnTab(New IxriRix.Bitwise_1(), "The Bitwise AND (Part 2)"))
+        Assert.StartsWith("Hence, the result is 00000100, which is 4 in 8-bit binary.", said.Last())
+    End Sub
+
+    <Fact>
     Public Sub EveryEnumerationSlideHasItsPicture()
         Dim tabs = OnTab(New IxriRix.EnumCLR(), "Specifying Values for Enum Constants")
         For Each page As TabPage In tabs.TabPages
