@@ -133,4 +133,8 @@ Public Class Form1
         ' Form4 is the default form instance, just like Form2 in GlassButton1_Click.
         Form4.Show()
     End Sub
+
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -119,4 +119,8 @@ Public Class Form12
             synth.SpeakAsync("You specify an rvalue reference type using two ampersands following the type name. The first statement defines the variable x with the initial value 5, and the second statement defines an rvalue reference, rx , that references x . This shows that you can initialize an rvalue reference with an lvalue so it that can work just like an lvalue reference. Here, the rvalue reference is initialized to reference the result of evaluating the expression, which is a temporary value — an rvalue. You cannot do this with an lvalue reference. While, the above code fragments relating to references illustrate how lvalue an rvalue references are defined and initialized, this is not how they are typically used. The primary application for both types of references is in defining functions where they can be of immense value.")
         End If
     End Sub
+
+    Private Sub Form12_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -160,4 +160,7 @@ Public Class Form13
     '*****************************************************************************************
     '*****************************************************************************************
 
+    Private Sub Form13_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

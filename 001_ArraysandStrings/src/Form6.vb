@@ -142,4 +142,8 @@ Public Class Form6
     Private Sub GTitleBar1_Load(sender As Object, e As EventArgs) Handles GTitleBar1.Load
 
     End Sub
+
+    Private Sub Form6_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -24,4 +24,8 @@ Public Class Form1
         Dim f As New Form4
         f.Show()
     End Sub
+
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

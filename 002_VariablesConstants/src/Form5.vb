@@ -14,4 +14,8 @@ Public Class Form5
         synth.SelectVoiceByHints(VoiceGender.Female)
         synth.SpeakAsync("Initializing Variables. Giving a variable a value when it is declared is called initializing it. Write an equals sign and the value after the variable's name, for example, int count equals 0. A local variable that is not initialized holds an unknown, garbage value, so always give it a value before you read it. A variable can also get its value from the keyboard. The input stream cin, from the header iostream, reads a value into a variable with the extraction operator. For example, cin age reads a whole number into age. Several values can be read in one statement.")
     End Sub
+
+    Private Sub Form5_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

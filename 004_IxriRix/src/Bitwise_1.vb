@@ -94,4 +94,8 @@ Public Class Bitwise_1
         Animator1.Hide(Panel1, False, Nothing)
 
     End Sub
+
+    Private Sub Bitwise_1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

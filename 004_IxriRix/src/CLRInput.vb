@@ -27,4 +27,7 @@ Public Class CLRInput
         synth.SelectVoiceByHints(VoiceGender.Female)
         synth.SpeakAsync(topic)
     End Sub
+    Private Sub CLRInput_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

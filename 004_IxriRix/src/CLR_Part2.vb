@@ -146,4 +146,8 @@ Public Class CLR_Part2
 
 
     End Sub
+
+    Private Sub CLR_Part2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

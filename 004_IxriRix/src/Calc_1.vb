@@ -19,4 +19,8 @@ Public Class Calc_1
         Me.Hide()
         Calc_2.Show()
     End Sub
+
+    Private Sub Calc_1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

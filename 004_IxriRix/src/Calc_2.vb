@@ -32,4 +32,8 @@ Public Class Calc_2
         ' Pausing leaves any queued speech in place, and Hide keeps this form alive.
         synth.Pause()
     End Sub
+
+    Private Sub Calc_2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

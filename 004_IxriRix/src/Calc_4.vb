@@ -27,4 +27,8 @@ Public Class Calc_4
         synth.Dispose()
         Me.Close()
     End Sub
+
+    Private Sub Calc_4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -42,4 +42,8 @@ Public Class Calc_7
         synth.SelectVoiceByHints(VoiceGender.Female)
         synth.SpeakAsync(topic)
     End Sub
+
+    Private Sub Calc_7_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -29,4 +29,7 @@ Public Class Ch1_1
         synth.SelectVoiceByHints(VoiceGender.Female)
         synth.SpeakAsync(topic)
     End Sub
+    Private Sub Ch1_1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

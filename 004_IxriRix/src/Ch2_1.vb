@@ -27,4 +27,7 @@ Public Class Ch2_1
         synth.SelectVoiceByHints(VoiceGender.Female)
         synth.SpeakAsync(topic)
     End Sub
+    Private Sub Ch2_1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -25,4 +25,7 @@ Public Class ForEachCLR
         synth.SelectVoiceByHints(VoiceGender.Female)
         synth.SpeakAsync(topic)
     End Sub
+    Private Sub ForEachCLR_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -211,4 +211,7 @@ Public Class Form1
         Form7.Show()
     End Sub
 
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

@@ -89,4 +89,8 @@ Public Class Form12
         ' than opening new ones.
         Form17.Show()
     End Sub
+
+    Private Sub Form12_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class

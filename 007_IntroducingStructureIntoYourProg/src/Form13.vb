@@ -116,4 +116,7 @@ Public Class Form13
         Form15.Show()
     End Sub
 
+    Private Sub Form13_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        synth.Dispose()
+    End Sub
 End Class
