@@ -49,7 +49,7 @@ Public Class Part004LessonsATests
         Dim tabs = Find(Of TabControl)(window, "TabControl1")
         Assert.InRange(tabs.TabCount, 2, 4)
         ' Last to first, so that every selection is a change: each tab shows a heading and its lesson
-        ' text, speaks that text, and has no button (DECISIONS item 5).
+        ' text, speaks that text, and has no button.
         For i = tabs.TabCount - 1 To 0 Step -1
             Dim page = tabs.TabPages(i)
             Dim index = i
