@@ -146,14 +146,14 @@ Partial Public Class Form1
                 Dim ch4 As New Arrays_and_Strings.Form1
                 ch4.Show()
             Case "Character Arrays"
-                Dim s As New Arrays_and_Strings.Form6
-                s.Show()
+                Dim charArrays As New Arrays_and_Strings.Form6
+                charArrays.Show()
             Case "References"
-                Dim stri As New Arrays_and_Strings.Form12
-                stri.Show()
+                Dim references As New Arrays_and_Strings.Form12
+                references.Show()
             Case "Native C++ String Functions"
-                Dim strin As New Arrays_and_Strings.Form13
-                strin.Show()
+                Dim stringFunctions As New Arrays_and_Strings.Form13
+                stringFunctions.Show()
             Case "Array of Pointers"
                 Pointers_2.Show()
             Case "Pointers"

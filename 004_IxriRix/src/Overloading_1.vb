@@ -26,8 +26,8 @@ Public Class Overloading_1
     ''' </summary>
     Private Sub TabControl1_Selected(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
         If CheckBox1.Checked = False Then
-            Dim str As String = TabControl1.SelectedTab.Text
-            If str = "Introduction" Then
+            Dim tabName As String = TabControl1.SelectedTab.Text
+            If tabName = "Introduction" Then
                 ' A disposed synthesizer cannot be reused, so each narrated tab stops and disposes
                 ' the old one, then creates a fresh one. This cuts off the previous tab's speech
                 ' before the new text starts.
@@ -40,25 +40,25 @@ Public Class Overloading_1
                 ' plays.
                 synth.SpeakAsync("Operator overloading is a very important part of C++ that lets you make standard operators work with objects of your own types. Using operator overloading you can write a function that redefines a particular operator so that it does a specific action when used with objects of a class. Operator overloading does not let you define new operators or change the precedence of operators. There are some operators you cannot overload.")
 
-            ElseIf str = "Overloading an Operator" Then
+            ElseIf tabName = "Overloading an Operator" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("To overload an operator, you write a special function. Here’s a declaration to overload the greater than operator for the class C Box. Here, operator is a keyword. Combined with an operator, it defines an operator function. The function name here is operator greater than. You can write an operator function with or without the space between the keyword operator and the operator itself, as long as there is no ambiguity.")
 
-            ElseIf str = "Ambiguity in Function Names" Then
+            ElseIf tabName = "Ambiguity in Function Names" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("The ambiguity arises with operators with names rather than symbols, for example new or delete. If you were to write operator new or operator delete without a space, they are legal names for functions; so for operator functions with these names, you must leave a space between the keyword operator and the operator itself. You can also write operator brackets brakcets. Here, we are overloading the operator brackets. Note that you declare the operator greater than function as const because it does not modify data members of the class. With the operator greater than function, the right operand will be defined by the function parameter.We show the definition for the operator greater than function in the next tab.")
 
-            ElseIf str = "Extending the Overloading" Then
+            ElseIf tabName = "Extending the Overloading" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Our current definition for the function does not let us compare objects with numerical values. To support this, you would need to write another version of the operator greater than function as an overloaded function. Of course, we could implement an operator less than function and then rewriting the above statement. But in object orientation, we want that the use of objects should be natural.")
 
-            ElseIf str = "Full Support for Comparison" Then
+            ElseIf tabName = "Full Support for Comparison" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)

@@ -19,8 +19,8 @@ Public Class Pointers_1
         ' While muted, the synthesizer has already been disposed by CheckBox1_CheckedChanged. This
         ' check keeps it from being touched in that state.
         If CheckBox1.Checked = False Then
-            Dim context As String = TabControl1.SelectedTab.Text
-            If context = "Introduction" Then
+            Dim tabName As String = TabControl1.SelectedTab.Text
+            If tabName = "Introduction" Then
                 ' The old synthesizer is stopped and thrown away rather than reused. SpeakAsync on
                 ' the same instance would queue this tab's text behind the previous tab's
                 ' unfinished narration.
@@ -35,7 +35,7 @@ Public Class Pointers_1
                                    "pointer, you must make it point to a memory location that holds a value of a particular datatype. For example, " &
                                    "you can have pointers to int, char, string, etc. We'll first cover the basics of pointers, and then look " &
                                    "at arrays, which will be required to continue.")
-            ElseIf context = "Declaring Pointers" Then
+            ElseIf tabName = "Declaring Pointers" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -43,14 +43,14 @@ Public Class Pointers_1
                                  "whether the asterisk (which denotes that it’s a pointer) is with the variable name or with the " &
                                  "datatype. You can also mix declarations. It's a common convention in C++ to put the letter p at the beginning " &
                                  "of a pointer variable name to denote that it’s a pointer.")
-            ElseIf context = "The Address-Of Operator" Then
+            ElseIf tabName = "The Address-Of Operator" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("So you have a variable, and a pointer to that datatype. To make the pointer hold the memory address of the variable, you " &
                                  "use the address-of operator as shown. This concept is important. The variable num holds the value 5, and has a memory " &
                                  "address of its own, say 1001. pnum is a pointer, which holds the address value 1001.")
-            ElseIf context = "The Indirection Operator" Then
+            ElseIf tabName = "The Indirection Operator" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -58,7 +58,7 @@ Public Class Pointers_1
                                  "Using the pointer, you can also modify the value of the original variable, and this gets pretty useful. To access the value " &
                                   "of a variable, you use the indirection operator. Shown is how you use it. We'll discuss arithmetic with pointers shortly. Using " &
                                   "the indirection operator to get the value of the variable is also called de-referencing the pointer.")
-            ElseIf context = "Initializing Pointers" Then
+            ElseIf tabName = "Initializing Pointers" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -67,7 +67,7 @@ Public Class Pointers_1
                                  "how to declare and initialize pointers. But many a time, you won’t want to initialize pointers just during " &
                                  "declaration. In that case, you can make the pointer point to nothing. For that you use the keyword null P T R. " &
                                  "Shown is how you make a pointer point to nothing.")
-            ElseIf context = "Pointers to Char" Then
+            ElseIf tabName = "Pointers to Char" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -75,7 +75,7 @@ Public Class Pointers_1
                                  "of type const char terminating with the slah 0 character, and then stores the address of the first " &
                                  "character literal in the pointer sentence. Shown an example of working with character pointers. " &
                                  "Before continuing with pointers, we’ll cover arrays.")
-            ElseIf context = "Memory Usage by Pointers" Then
+            ElseIf tabName = "Memory Usage by Pointers" Then
                 synth.Dispose()
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
@@ -102,8 +102,8 @@ Public Class Pointers_1
         ElseIf CheckBox1.Checked = False Then
             ' Unmuting restarts the current tab's narration from the beginning. Where the speech
             ' stopped when muted is not kept.
-            Dim context As String = TabControl1.SelectedTab.Text
-            If context = "Introduction" Then
+            Dim tabName As String = TabControl1.SelectedTab.Text
+            If tabName = "Introduction" Then
                 ' No Dispose here, because the previous instance was already disposed when the box
                 ' was checked.
                 synth = New SpeechSynthesizer
@@ -114,27 +114,27 @@ Public Class Pointers_1
                                    "pointer, you must make it point to a memory location that holds a value of a particular datatype. For example, " &
                                    "you can have pointers to int, char, string, etc. We'll first cover the basics of pointers, and then look " &
                                    "at arrays, which will be required to continue.")
-            ElseIf context = "Declaring Pointers" Then
+            ElseIf tabName = "Declaring Pointers" Then
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("As you know, you can declare pointers to point to a specific datatype. You can declare pointers as shown. It doesn't really matter " &
                                  "whether the asterisk (which denotes that it’s a pointer) is with the variable name or with the " &
                                  "datatype. You can also mix declarations. It's a common convention in C++ to put the letter p at the beginning " &
                                  "of a pointer variable name to denote that it’s a pointer.")
-            ElseIf context = "The Address-Of Operator" Then
+            ElseIf tabName = "The Address-Of Operator" Then
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("So you have a variable, and a pointer to that datatype. To make the pointer hold the memory address of the variable, you " &
                                  "use the address-of operator as shown. This concept is important. The variable num holds the value 5, and has a memory " &
                                  "address of its own, say 1001. pnum is a pointer, which holds the address value 1001.")
-            ElseIf context = "The Indirection Operator" Then
+            ElseIf tabName = "The Indirection Operator" Then
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("You’ve learnt how to make a pointer point to a variable. The question now arises, what do I do with this pointer? " &
                                  "Using the pointer, you can also modify the value of the original variable, and this gets pretty useful. To access the value " &
                                   "of a variable, you use the indirection operator. Shown is how you use it. We'll discuss arithmetic with pointers shortly. Using " &
                                   "the indirection operator to get the value of the variable is also called de-referencing the pointer.")
-            ElseIf context = "Initializing Pointers" Then
+            ElseIf tabName = "Initializing Pointers" Then
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("You should note that it is very important to initialize pointers. Otherwise they can " &
@@ -142,14 +142,14 @@ Public Class Pointers_1
                                  "how to declare and initialize pointers. But many a time, you won’t want to initialize pointers just during " &
                                  "declaration. In that case, you can make the pointer point to nothing. For that you use the keyword null P T R. " &
                                  "Shown is how you make a pointer point to nothing.")
-            ElseIf context = "Pointers to Char" Then
+            ElseIf tabName = "Pointers to Char" Then
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("A pointer to a char can be initialized to a string literal as shown. This makes an array " &
                                  "of type const char terminating with the slah 0 character, and then stores the address of the first " &
                                  "character literal in the pointer sentence. Shown an example of working with character pointers. " &
                                  "Before continuing with pointers, we’ll cover arrays.")
-            ElseIf context = "Memory Usage by Pointers" Then
+            ElseIf tabName = "Memory Usage by Pointers" Then
                 synth = New SpeechSynthesizer
                 synth.SelectVoiceByHints(VoiceGender.Female)
                 synth.SpeakAsync("Although they may be a bit different, pointers are still variables, and they do " &

@@ -8,8 +8,8 @@ Public Class Pointers_2
     ''' </summary>
     Private Sub TabControl1_Selected(sender As Object, e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
         If Not CheckBox1.Checked Then
-            Dim x As String = TabControl1.SelectedTab.Text
-            Select Case x
+            Dim tabName As String = TabControl1.SelectedTab.Text
+            Select Case tabName
                 Case "Arrays of Pointers"
                     ' Dispose stops the current SpeakAsync; the synthesizer is then replaced
                     ' because a disposed instance cannot speak again.
@@ -65,8 +65,8 @@ Public Class Pointers_2
         ElseIf CheckBox1.Checked = False Then
             ' SelectedTab is read at the moment of unmuting, so the narration matches whatever
             ' slide is showing.
-            Dim x As String = TabControl1.SelectedTab.Text
-            Select Case x
+            Dim tabName As String = TabControl1.SelectedTab.Text
+            Select Case tabName
                 Case "Arrays of Pointers"
                     synth.Dispose()
                     synth = New System.Speech.Synthesis.SpeechSynthesizer
